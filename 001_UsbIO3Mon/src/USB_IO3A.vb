@@ -6,8 +6,8 @@ Module USB_IO3A
     Private Declare Function MPUSBGetDeviceCount Lib "mpusbapi_vb.dll" Alias "MPUSBGetDeviceCount" (ByVal pVID_PID As String) As Integer
     Private Declare Function MPUSBOpen Lib "mpusbapi_vb.dll" Alias "MPUSBOpen" (ByVal instance As Integer, ByVal pVID_PID As String, ByVal pEP As String, ByVal dwDir As Integer, ByVal dwReserved As Integer) As Integer
     Private Declare Function MPUSBClose Lib "mpusbapi_vb.dll" Alias "MPUSBClose" (ByVal handle As Integer) As Integer
-    Private Declare Function MPUSBRead Lib "mpusbapi_vb.dll" Alias "MPUSBRead" (ByVal handle As Integer, ByVal pData As Integer, ByVal dwLen As Integer, ByRef pLength As Integer, ByVal dwMilliseconds As Integer) As Integer
-    Private Declare Function MPUSBWrite Lib "mpusbapi_vb.dll" Alias "MPUSBWrite" (ByVal handle As Integer, ByVal pData As Integer, ByVal dwLen As Integer, ByRef pLength As Integer, ByVal dwMilliseconds As Integer) As Integer
+    Private Declare Function MPUSBRead Lib "mpusbapi_vb.dll" Alias "MPUSBRead" (ByVal handle As Integer, ByVal pData As IntPtr, ByVal dwLen As Integer, ByRef pLength As Integer, ByVal dwMilliseconds As Integer) As Integer
+    Private Declare Function MPUSBWrite Lib "mpusbapi_vb.dll" Alias "MPUSBWrite" (ByVal handle As Integer, ByVal pData As IntPtr, ByVal dwLen As Integer, ByRef pLength As Integer, ByVal dwMilliseconds As Integer) As Integer
     Private Declare Function MPUSBReadInt Lib "mpusbapi_vb.dll" Alias "MPUSBReadInt" (ByVal handle As Integer, ByVal pData As Integer, ByVal dwLen As Integer, ByRef pLength As Integer, ByVal dwMilliseconds As Integer) As Integer
     Private Declare Function GetLastError Lib "kernel32" Alias "GetLastError" () As Integer
 
@@ -98,18 +98,18 @@ Module USB_IO3A
 
     Private Function Send_Receive(ByRef SendData() As Byte, ByRef SendLength As Integer, ByRef ReceiveData() As Byte, _
                                     ByRef ReceiveLength As Integer, ByVal SendDelay As Integer, ByVal ReceiveDelay As Integer) As Integer
-        Dim SendAddr, ReceiveAddr As Integer
+        Dim SendAddr, ReceiveAddr As IntPtr
         Dim tmpLength, RcvTmp As Integer
         Dim SendHandle, ReceiveHandle As System.Runtime.InteropServices.GCHandle
 
 
-        ' Both arrays are pinned so the DLL gets fixed addresses for the whole call. ToInt32
-        ' expects the address to fit in 32 bits. Every exit path must free both handles.
+        ' Both arrays are pinned so the DLL gets fixed addresses for the whole call. Every exit
+        ' path must free both handles.
         SendHandle = System.Runtime.InteropServices.GCHandle.Alloc(SendData, System.Runtime.InteropServices.GCHandleType.Pinned)
-        SendAddr = SendHandle.AddrOfPinnedObject.ToInt32
+        SendAddr = SendHandle.AddrOfPinnedObject
 
         ReceiveHandle = System.Runtime.InteropServices.GCHandle.Alloc(ReceiveData, System.Runtime.InteropServices.GCHandleType.Pinned)
-        ReceiveAddr = ReceiveHandle.AddrOfPinnedObject.ToInt32
+        ReceiveAddr = ReceiveHandle.AddrOfPinnedObject
         RcvTmp = ReceiveLength
         If ((myOutPipe <> INVALID_HANDLE_VALUE) And (myInPipe <> INVALID_HANDLE_VALUE)) Then
 
@@ -154,12 +154,12 @@ Module USB_IO3A
 
 
     Private Function Send(ByRef SendData() As Byte, ByRef SendLength As Integer, ByVal SendDelay As Integer) As Integer
-        Dim SendAddr As Integer
+        Dim SendAddr As IntPtr
         Dim tmpLength As Integer
         Dim SendHandle As System.Runtime.InteropServices.GCHandle
 
         SendHandle = System.Runtime.InteropServices.GCHandle.Alloc(SendData, System.Runtime.InteropServices.GCHandleType.Pinned)
-        SendAddr = SendHandle.AddrOfPinnedObject.ToInt32
+        SendAddr = SendHandle.AddrOfPinnedObject
 
         If ((myOutPipe <> INVALID_HANDLE_VALUE) And (myInPipe <> INVALID_HANDLE_VALUE)) Then
             If MPUSBWrite(myOutPipe, SendAddr, SendLength, tmpLength, SendDelay) = MPUSB_SUCCESS Then
@@ -176,12 +176,12 @@ Module USB_IO3A
 
     Private Function GetStrUSB(ByVal tout As Integer) As String
         Dim i As Short
-        Dim md As Integer
+        Dim md As IntPtr
         Dim ReceiveHandle As System.Runtime.InteropServices.GCHandle
         Dim rcva As String = ""
 
         ReceiveHandle = System.Runtime.InteropServices.GCHandle.Alloc(Rec_Buf, System.Runtime.InteropServices.GCHandleType.Pinned)
-        md = ReceiveHandle.AddrOfPinnedObject.ToInt32
+        md = ReceiveHandle.AddrOfPinnedObject
         UsbIO3A_Main.Sleep(1)
         If MPUSBRead(myInPipe, md, BUF_SIZE, LenRcv, tout) <> MPUSB_FAIL Then
             For i = 0 To LenRcv - 1
@@ -259,12 +259,12 @@ Module USB_IO3A
 
     Private Function USB_Read() As String
         Dim i As Short
-        Dim a1 As Integer
+        Dim a1 As IntPtr
         Dim rcva As String = ""
         Dim ReceiveHandle As System.Runtime.InteropServices.GCHandle
 
         ReceiveHandle = System.Runtime.InteropServices.GCHandle.Alloc(Rec_Buf, System.Runtime.InteropServices.GCHandleType.Pinned)
-        a1 = ReceiveHandle.AddrOfPinnedObject.ToInt32
+        a1 = ReceiveHandle.AddrOfPinnedObject
 
         ' MP_WRITE has the same value, 0, as MPUSB_FAIL.
         If MPUSBRead(myInPipe, a1, BUF_SIZE, LenRcv, 1000) <> MP_WRITE Then

@@ -206,3 +206,76 @@ int board_reply(const char *id, unsigned char *data, int max)
     b->count--;
     return n;
 }
+
+/* ---------------------------------------------------------------- mpusbapi_vb: handles 1 to 16 */
+
+#define MP_WRITE 0
+#define MP_READ 1
+#define PIPES_MAX 16
+
+static struct pipe {
+    struct board *board;  /* NULL while closed */
+    int dir;
+} pipes[PIPES_MAX];
+
+/* The board behind an open pipe of that direction; otherwise last error 6 and NULL. */
+static struct board *pipe_board(int handle, int dir)
+{
+    if (handle < 1 || handle > PIPES_MAX || !pipes[handle - 1].board || pipes[handle - 1].dir != dir) {
+        last_error = ERROR_INVALID_HANDLE;
+        return NULL;
+    }
+    return pipes[handle - 1].board;
+}
+
+int MPUSBGetDeviceCount(const char *vid_pid)
+{
+    return board_present(vid_pid) ? 1 : 0;
+}
+
+/* A pipe of board instance 0 (one board for each vid_pid); -1 when it cannot be opened. */
+int MPUSBOpen(int instance, const char *vid_pid, const char *ep, int dir, int reserved)
+{
+    int h;
+    (void)ep;
+    (void)reserved;
+    if (instance != 0 || !board_present(vid_pid))
+        return -1;
+    for (h = 0; h < PIPES_MAX; h++)
+        if (!pipes[h].board) {
+            pipes[h].board = find_board(vid_pid);
+            pipes[h].dir = dir;
+            return h + 1;
+        }
+    return -1;
+}
+
+int MPUSBClose(int handle)
+{
+    if (handle < 1 || handle > PIPES_MAX || !pipes[handle - 1].board) {
+        last_error = ERROR_INVALID_HANDLE;
+        return 0;
+    }
+    pipes[handle - 1].board = NULL;
+    return 1;
+}
+
+int MPUSBWrite(int handle, const unsigned char *data, int len, int *written, int ms)
+{
+    struct board *b = pipe_board(handle, MP_WRITE);
+    (void)ms;
+    *written = 0;
+    if (!b || !board_command(b->id, data, len))
+        return 0;
+    *written = len;
+    return 1;
+}
+
+int MPUSBRead(int handle, unsigned char *data, int len, int *received, int ms)
+{
+    struct board *b = pipe_board(handle, MP_READ);
+    int n = b ? board_reply(b->id, data, len) : -1;
+    (void)ms;
+    *received = n < 0 ? 0 : n;
+    return n >= 0;
+}
