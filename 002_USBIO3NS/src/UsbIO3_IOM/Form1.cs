@@ -1853,6 +1853,65 @@ namespace UsbIO3_IOM
 		}
 
 		//---------------======
+		private void Form1_Load(object sender, EventArgs e)
+		{
+			for (int i = 0; i < 0x40; i += 0x10) {
+				for (int j = 0; j < 8; j++) {
+					string pt = UsbIO3_IOM.Module1.lk(i + j, 2);
+					cmbBytePT.Items.Add(pt);
+					cmbBtOnPT.Items.Add(pt);
+					cmbBtOffPT.Items.Add(pt);
+					cmbInPort.Items.Add(pt);
+					cmbQPort.Items.Add(pt);
+				}
+				cmbFBport.Items.Add(UsbIO3_IOM.Module1.lk(i, 2));
+			}
+			for (int i = 0; i < 256; i++) {
+				cmbByteDT.Items.Add(UsbIO3_IOM.Module1.lk(i, 2));
+			}
+			for (int i = 0; i < 8; i++) {
+				cmbBtOnBT.Items.Add(UsbIO3_IOM.Module1.lk(i, 1));
+				cmbBtOffBT.Items.Add(UsbIO3_IOM.Module1.lk(i, 1));
+			}
+
+			// lblOut_MouseDown and optPorts_CheckedChanged read the index from Tag.
+			lblOuts = new Label[] { lblOut0, lblOut1, lblOut2, lblOut3, lblOut4, lblOut5, lblOut6, lblOut7 };
+			lblInps = new Label[] { lblInp0, lblInp1, lblInp2, lblInp3, lblInp4, lblInp5, lblInp6, lblInp7 };
+			optPorts = new RadioButton[] { optPort0, optPort1, optPort2, optPort3 };
+			for (int i = 0; i < 8; i++) {
+				lblOuts[i].Tag = i;
+				lblInps[i].Tag = i;
+			}
+			for (int i = 0; i < 4; i++) {
+				optPorts[i].Tag = i;
+			}
+
+			// The form starts closed, as cmdClose_Click leaves it.
+			cmdClose_Click(cmdClose, EventArgs.Empty);
+			TimIOM.Interval = 100;
+		}
+
+		//---------------======
+		// RDT is kx's 32 hex digits: the 8 output bytes, then the 8 input bytes. Each bit takes
+		// two characters of its row, bit 0 leftmost.
+		private void DisplayIOM(string RDT)
+		{
+			for (int i = 0; i < 8; i++) {
+				lblOuts[i].Text = BitRow(UsbIO3_IOM.Module1.lo(RDT.Substring(i * 2), 2));
+				lblInps[i].Text = BitRow(UsbIO3_IOM.Module1.lo(RDT.Substring(16 + i * 2), 2));
+			}
+		}
+
+		private static string BitRow(int data)
+		{
+			string row = "";
+			for (int b = 0; b < 8; b++) {
+				row += ((data & (1 << b)) != 0) ? " 1" : " 0";
+			}
+			return row;
+		}
+
+		//---------------======
 
 		private void button1_Click(object sender, EventArgs e) {
 		}
