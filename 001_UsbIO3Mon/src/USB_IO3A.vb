@@ -37,7 +37,7 @@ Module USB_IO3A
     Public ExtIoFA As Short
 
     Private TST As String
-    Private OpenFlg As Boolean               'True: OpenFlg 'False:CloseFlg
+    Public OpenFlagA As Boolean              'True: Open 'False:Close
     Private IomFlg As Boolean          ' True : completion
     Private UerrN As Integer                 'Not response to USB command
     Private UerrR As Integer                 'OK but retry over
@@ -51,7 +51,7 @@ Module USB_IO3A
 
     Private Sub OpenMPUSBDevice()
         Dim idx As Integer
-        OpenFlg = False
+        OpenFlagA = False
 
         idx = MPUSBGetDeviceCount(vid_pid)
         ' erfA becomes 0 only when both pipes open. Callers treat any other value as failure.
@@ -75,7 +75,7 @@ Module USB_IO3A
                 Exit Sub
             Else
                 erfA = 0
-                OpenFlg = True
+                OpenFlagA = True
             End If
         Else
             MsgBox("Peripheral device is not connected")
@@ -93,7 +93,7 @@ Module USB_IO3A
             MPUSBClose(myInPipe)
             myInPipe = INVALID_HANDLE_VALUE
         End If
-        OpenFlg = False
+        OpenFlagA = False
     End Sub
 
     Private Function Send_Receive(ByRef SendData() As Byte, ByRef SendLength As Integer, ByRef ReceiveData() As Byte, _
@@ -292,19 +292,19 @@ Module USB_IO3A
 
         OpenMPUSBDevice()
         If (erfA = 0) Then
-            OpenFlg = True
+            OpenFlagA = True
         Else
-            OpenFlg = False
+            OpenFlagA = False
         End If
 
     End Sub
 
     Public Sub USB_Close_A()
 
-        If Not (OpenFlg) Then Exit Sub
+        If Not (OpenFlagA) Then Exit Sub
 
         CloseMPUSBDevice()
-        OpenFlg = False
+        OpenFlagA = False
 
     End Sub
 
@@ -538,7 +538,7 @@ Module USB_IO3A
         Dim erf As Short
         Dim RCNT As Short
 
-        If Not (OpenFlg) Then
+        If Not (OpenFlagA) Then
             UsbSndGetRep = -1
             Exit Function
         End If

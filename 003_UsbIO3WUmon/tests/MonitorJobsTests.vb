@@ -15,6 +15,7 @@ Public Class MonitorJobsTests
         File.WriteAllText(Path.Combine(Folder, "UsbIO3Mon.ini"), "120,80,32" & vbCrLf)
         frmUsbIO3MainInit()
         Assert.Equal({120, 80, 32}, {IoFrmTop, IoFrmLeft, CInt(PTiom)})
+        PTiom = 0
     End Sub
 
     <Fact>
