@@ -96,9 +96,9 @@ Partial Friend Class frmUsbIO3Main
 
         Dim Cancel As Boolean = eventArgs.Cancel
         Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
-        ' The position is stored in twips before frmUsbIO3MainSave runs.
-        IoFrmTop = VB6.PixelsToTwipsY(Me.Top)
-        IoFrmLeft = VB6.PixelsToTwipsX(Me.Left)
+        ' The position is stored in pixels, as Main reads it back, before frmUsbIO3MainSave runs.
+        IoFrmTop = Me.Top
+        IoFrmLeft = Me.Left
         frmUsbIO3MainSave()
         ' Only boards marked open are closed here.
         If CloseF = 0 Then
@@ -453,6 +453,14 @@ ExitProc:
         End If
     End Sub
 
+    Private Sub optPortA_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optPortA.CheckedChanged
+
+        If eventSender.Checked Then
+            Dim Index As Short = optPortA.GetIndex(eventSender)
+            SetPortEnableA(Index)
+        End If
+    End Sub
+
     Private Sub TimIOM_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TimIOM.Tick
         Dim SB1 As String
         If CloseF = 0 Then
@@ -464,6 +472,30 @@ ExitProc:
                 ConFlg = True
             Else
                 ConFlg = 0
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same polling as TimIOM_Tick, for the second board; lblConfA follows ConFlgA as the main loop
+    ''' makes lblConf follow ConFlg.
+    ''' </summary>
+    Private Sub TimIOMA_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TimIOMA.Tick
+        Dim SB1 As String
+        If CloseFA = 0 Then
+            SB1 = GetIOblockData_A((PTiomA))
+            If Len(SB1) >= 32 Then
+                DisplayIOMA(gRcvA)
+                ConFlgA = True
+            Else
+                ConFlgA = 0
+            End If
+            If ConFlgA = -1 Then
+                Me.Controls("lblConfA").BackColor = System.Drawing.ColorTranslator.FromOle(&H80FF80)
+                Me.Controls("lblConfA").Text = "               Comm  On"
+            Else
+                Me.Controls("lblConfA").BackColor = System.Drawing.ColorTranslator.FromOle(&H8080FF)
+                Me.Controls("lblConfA").Text = "               Comm Off"
             End If
         End If
     End Sub
@@ -518,6 +550,56 @@ ExitProc:
                 End If
             Next i
             lblOut.Item(Pt1 \ 2).Text = mg
+        Next Pt1
+    End Sub
+
+    ''' <summary>
+    ''' Same layout as ReformIOB, filling OutTblA and BlkInTblA from the second board's reply.
+    ''' </summary>
+    Public Sub ReformIOBA(ByRef r As String, ByRef pt As Short)
+        Dim j, i, cn As Short
+        pt = Val("&H" & Mid(r, 3, 1))
+        cn = pt * 8
+        j = 0
+        For i = 0 To 7
+            OutTblA(cn + i) = Val("&H" & Mid(r, 6 + j, 2))
+            j = j + 2
+        Next i
+        For i = 0 To 7
+            BlkInTblA(i) = Val("&H" & Mid(r, 6 + j, 2))
+            j = j + 2
+        Next i
+    End Sub
+
+    ''' <summary>
+    ''' Same drawing as DisplayIOM, on the second board's labels.
+    ''' </summary>
+    Public Sub DisplayIOMA(ByRef Recv As String)
+        Dim mg As String
+        Dim i, Pt As Short
+        Dim Pt1 As Short
+        Call ReformIOBA(Recv, Pt)
+        For Pt1 = 0 To 15 Step 2
+            mg = lblInpA.Item(Pt1 \ 2).Text
+            For i = 0 To 15 Step 2
+                If (BlkInTblA(Pt1 \ 2) And (2 ^ (i \ 2))) <> 0 Then
+                    Mid(mg, i + 1, 2) = " 1"
+                Else
+                    Mid(mg, i + 1, 2) = " 0"
+                End If
+            Next i
+            lblInpA.Item(Pt1 \ 2).Text = mg
+        Next Pt1
+        For Pt1 = 0 To 15 Step 2
+            mg = lblOutA.Item(Pt1 \ 2).Text
+            For i = 0 To 15 Step 2
+                If (OutTblA((Pt * 8) + Pt1 \ 2) And (2 ^ (i \ 2))) <> 0 Then
+                    Mid(mg, i + 1, 2) = " 1"
+                Else
+                    Mid(mg, i + 1, 2) = " 0"
+                End If
+            Next i
+            lblOutA.Item(Pt1 \ 2).Text = mg
         Next Pt1
     End Sub
 
