@@ -33,19 +33,4 @@ Friend Module Monitor
         f.cmdOutClr.PerformClick()
         Return f
     End Function
-
-    ''' <summary>Lets the form handle its events, its timer among them, for a while.</summary>
-    Public Sub Pump(ByVal ms As Integer)
-        Dim t = Environment.TickCount
-        Do While Environment.TickCount - t < ms
-            Application.DoEvents()
-            Threading.Thread.Sleep(5)
-        Loop
-    End Sub
-
-    ''' <summary>A mouse press on a label at pixel (x, y), as the label raises it.</summary>
-    Public Sub Press(ByVal l As Label, ByVal x As Integer, ByVal y As Integer)
-        Dim onMouseDown = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        onMouseDown.Invoke(l, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
-    End Sub
 End Module

@@ -4,11 +4,6 @@
 ''' </summary>
 Public Class MonitorJobsTests
 
-    ''' <summary>The pixel x of bit b's cell in an output row.</summary>
-    Friend Shared Function Cell(ByVal b As Integer) As Integer
-        Return (152 * b + 95) \ 15
-    End Function
-
     <Fact>
     Public Sub Start_ReadsTopLeftAndGroupFromTheIni()
         Shown()

@@ -35,8 +35,8 @@ Public Class MonitorRulesTests
         Dim f = Opened()
         Pump(300)
         Press(f.lblOut(2), 2, 5)
-        Press(f.lblOut(2), MonitorJobsTests.Cell(1), 12)
-        Press(f.lblOut(2), MonitorJobsTests.Cell(8), 5)
+        Press(f.lblOut(2), Cell(1), 12)
+        Press(f.lblOut(2), Cell(8), 5)
         Assert.Equal(0, CInt(PortQinp(CShort(&H2))))
     End Sub
 
@@ -45,7 +45,7 @@ Public Class MonitorRulesTests
         Dim f = Opened()
         PortOut(CShort(&H7), CShort(&HFF))
         Pump(300)
-        Press(f.lblOut(7), MonitorJobsTests.Cell(0), 5)
+        Press(f.lblOut(7), Cell(0), 5)
         Assert.Equal(&HFE, CInt(PortQinp(CShort(&H7))))
     End Sub
 

@@ -33,19 +33,4 @@ Friend Module Monitor
         f.cmdOutClrA.PerformClick()
         Return f
     End Function
-
-    ''' <summary>Lets the form handle its events, its timer among them, for a while.</summary>
-    Public Sub Pump(ByVal ms As Integer)
-        Dim t = Environment.TickCount
-        Do While Environment.TickCount - t < ms
-            Application.DoEvents()
-            Threading.Thread.Sleep(5)
-        Loop
-    End Sub
-
-    ''' <summary>A mouse press on bit b's cell of an output row, as the label raises it.</summary>
-    Public Sub Press(ByVal l As Label, ByVal b As Integer, Optional ByVal y As Integer = 5)
-        Dim onMouseDown = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        onMouseDown.Invoke(l, {New MouseEventArgs(MouseButtons.Left, 1, (152 * b + 95) \ 15, y, 0)})
-    End Sub
 End Module

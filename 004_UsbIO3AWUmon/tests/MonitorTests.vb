@@ -53,10 +53,10 @@ Public Class MonitorJobsTests
         Dim f = Opened()
         f.optPort(1).Checked = True
         Pump(300)
-        Press(f.lblOut(5), 3)
+        Press(f.lblOut(5), Cell(3), 5)
         Assert.Equal(&H8, CInt(PortQinp_A(CShort(&H15))))
         Pump(300)
-        Press(f.lblOut(5), 3)
+        Press(f.lblOut(5), Cell(3), 5)
         Assert.Equal(0, CInt(PortQinp_A(CShort(&H15))))
     End Sub
 
@@ -201,10 +201,10 @@ Public Class MonitorRulesTests
         Dim f = Opened()
         PortOut_A(CShort(&H7), CShort(&HFF))
         Pump(300)
-        Press(f.lblOut(7), 8)
-        Press(f.lblOut(7), 1, 12)
+        Press(f.lblOut(7), Cell(8), 5)
+        Press(f.lblOut(7), Cell(1), 12)
         Assert.Equal(&HFF, CInt(PortQinp_A(CShort(&H7))))
-        Press(f.lblOut(7), 0)
+        Press(f.lblOut(7), Cell(0), 5)
         Assert.Equal(&HFE, CInt(PortQinp_A(CShort(&H7))))
     End Sub
 End Class

@@ -32,19 +32,4 @@ Friend Module Monitor
         AllOutCls_A()
         Return f
     End Function
-
-    ''' <summary>Lets the form handle its events, its timers among them, for a while.</summary>
-    Public Sub Pump(ByVal ms As Integer)
-        Dim t = Environment.TickCount
-        Do While Environment.TickCount - t < ms
-            Application.DoEvents()
-            Threading.Thread.Sleep(5)
-        Loop
-    End Sub
-
-    ''' <summary>A mouse press on bit b's cell of an output row, as the label raises it.</summary>
-    Public Sub Press(ByVal l As Label, ByVal b As Integer)
-        Dim onMouseDown = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        onMouseDown.Invoke(l, {New MouseEventArgs(MouseButtons.Left, 1, (152 * b + 95) \ 15, 5, 0)})
-    End Sub
 End Module

@@ -52,13 +52,13 @@ Public Class MonitorTests
     Public Sub ClickABit_TogglesItOnThatPanelsBoard()
         Dim f = Opened()
         Pump(300)
-        Press(f.lblOut(5), 3)
-        Press(f.lblOutA(6), 1)
+        Press(f.lblOut(5), Cell(3), 5)
+        Press(f.lblOutA(6), Cell(1), 5)
         Assert.Equal({&H8, 0}, {CInt(PortQinp(CShort(&H5))), CInt(PortQinp_A(CShort(&H5)))})
         Assert.Equal({0, 2}, {CInt(PortQinp(CShort(&H6))), CInt(PortQinp_A(CShort(&H6)))})
         Pump(300)
-        Press(f.lblOut(5), 3)
-        Press(f.lblOutA(6), 1)
+        Press(f.lblOut(5), Cell(3), 5)
+        Press(f.lblOutA(6), Cell(1), 5)
         Assert.Equal({0, 0}, {CInt(PortQinp(CShort(&H5))), CInt(PortQinp_A(CShort(&H6)))})
     End Sub
 
