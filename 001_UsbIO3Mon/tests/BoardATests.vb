@@ -65,7 +65,7 @@ Public Class BoardATests
     Public Sub GetStatus_KeepsTheExtensionStatusAndVersion()
         GetStatus_A()
         Assert.Equal(&H3C, CInt(ExtIoFA))
-        Assert.Equal("USB-IO3 stand-in board V1.00", VerStrA)
+        Assert.Equal("Stand-in V1.00", VerStrA)
     End Sub
 
     <Fact>

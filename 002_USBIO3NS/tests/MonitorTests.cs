@@ -132,7 +132,7 @@ namespace USBIO3NS.Tests
 			Form1 f = Opened();
 			f.cmdStatusVersion.PerformClick();
 			Assert.Equal("0F", f.lblStatus.Text);
-			Assert.Equal("USB-IO3 stand-in board V1.00", f.lblVersion.Text);
+			Assert.Equal("Stand-in V1.00", f.lblVersion.Text);
 		}
 
 		[Fact]
@@ -164,11 +164,12 @@ namespace USBIO3NS.Tests
 	public class MonitorRulesTests
 	{
 		[Fact]
-		public void ClickBelowTheFirstLine_SendsNothing()
+		public void ClickBelowTheFirstLineOrRightOfBit7_SendsNothing()
 		{
 			Form1 f = Opened();
 			Pump(300);
 			Press(f.lblOut2, Cell(1), 16);
+			Press(f.lblOut2, Cell(8), 5);
 			Assert.Equal(0, USB_IO3.PortQinp(0x02));
 			Press(f.lblOut2, Cell(7), 15);
 			Assert.Equal(0x80, USB_IO3.PortQinp(0x02));

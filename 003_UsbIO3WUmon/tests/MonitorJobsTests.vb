@@ -128,7 +128,7 @@ Public Class MonitorJobsTests
         Dim f = Opened()
         f.cmdStatusVersion.PerformClick()
         Assert.Equal("0F", f.lblStatus.Text)
-        Assert.Equal("USB-IO3 stand-in board V1.00" & vbCr, f.lblVersion.Text)
+        Assert.Equal("Stand-in V1.00" & vbCr, f.lblVersion.Text)
     End Sub
 
     <Fact>

@@ -128,7 +128,7 @@ Public Class MonitorJobsTests
         Dim f = Opened()
         f.cmdStatusVersionA.PerformClick()
         Assert.Equal("0F", f.lblStatusA.Text)
-        Assert.Equal("USB-IO3 stand-in board V1.00", f.lblVersionA.Text)
+        Assert.Equal("Stand-in V1.00", f.lblVersionA.Text)
     End Sub
 
     <Fact>

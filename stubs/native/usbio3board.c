@@ -150,7 +150,7 @@ static void run(struct board *b, const char *cmd, char *reply)
     } else if (strcmp(cmd, "FC") == 0) {
         sprintf(reply, "FC=%02X", b->status);
     } else if (strcmp(cmd, "V") == 0) {
-        strcpy(reply, "USB-IO3 stand-in board V1.00");
+        strcpy(reply, "Stand-in V1.00");
     } else if (cmd[0] == 'F' && cmd[1] == 'B' && n == 4 && (g = hex_at(cmd + 2, 1)) >= 0 && g < 4) {
         /* group digit at 3, the 8 output and 8 input bytes of the group from 6 */
         sprintf(reply, "FB%.2s=", cmd + 2);
