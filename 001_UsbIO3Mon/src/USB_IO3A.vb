@@ -70,6 +70,7 @@ Module USB_IO3A
             myInPipe = MPUSBOpen(idx, vid_pid, in_pipe, MP_READ, 0)
             If ((myOutPipe = INVALID_HANDLE_VALUE) Or (myInPipe = INVALID_HANDLE_VALUE)) Then
                 MsgBox(Str(myOutPipe) + " " + Str(myInPipe) + " When open pipes, error occurs")
+                If (myOutPipe <> INVALID_HANDLE_VALUE) Then MPUSBClose(myOutPipe)
                 myOutPipe = INVALID_HANDLE_VALUE
                 myInPipe = INVALID_HANDLE_VALUE
                 Exit Sub
@@ -183,7 +184,9 @@ Module USB_IO3A
         ReceiveHandle = System.Runtime.InteropServices.GCHandle.Alloc(Rec_Buf, System.Runtime.InteropServices.GCHandleType.Pinned)
         md = ReceiveHandle.AddrOfPinnedObject
         UsbIO3A_Main.Sleep(1)
+        erfA = 1
         If MPUSBRead(myInPipe, md, BUF_SIZE, LenRcv, tout) <> MPUSB_FAIL Then
+            erfA = 0
             For i = 0 To LenRcv - 1
                 ' CR bytes are dropped while the reply is copied into the string.
                 If Rec_Buf(i) <> &HD Then rcva = rcva + Chr(Rec_Buf(i))
@@ -617,13 +620,15 @@ Module USB_IO3A
 
 
     ''' <summary>
-    ''' The handles are not reset before reopening. If the reopen fails, OpenMPUSBDevice sets both
-    ''' handles to INVALID_HANDLE_VALUE and erfA to 1.
+    ''' The handles are reset once closed, so they stay INVALID_HANDLE_VALUE, with erfA 1, if the
+    ''' reopen fails.
     ''' </summary>
     Private Sub USB_Close_ReOpen()
 
         Call MPUSBClose(myOutPipe)
         Call MPUSBClose(myInPipe)
+        myOutPipe = INVALID_HANDLE_VALUE
+        myInPipe = INVALID_HANDLE_VALUE
         Call WaitH(1000)
         Call OpenMPUSBDevice()
         Call WaitH(10)

@@ -16,6 +16,8 @@ Public Class BoardATests
         AllOutCls_A()
     End Sub
 
+    Private Declare Sub board_lose_replies Lib "mpusbapi_vb.dll" (ByVal id As String, ByVal n As Integer)
+
     Private Shared Function Pipe(ByVal name As String) As Integer
         Return GetType(USB_IO3A).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
     End Function
@@ -53,6 +55,12 @@ Public Class BoardATests
     Public Sub PortIinp_ReadsTheSettingsFilesInputs()
         Assert.Equal(&HC1, CInt(PortIinp_A(CShort(&H26))))
         Assert.Equal(0, CInt(PortIinp_A(CShort(&H27))))
+    End Sub
+
+    <Fact>
+    Public Sub AReplyThatDoesNotCome_IsAskedForAgainOnReopenedPipes()
+        board_lose_replies("vid_0b2d&pid_0053", 1)
+        Assert.Equal(&HC1, CInt(PortIinp_A(CShort(&H26))))
     End Sub
 
     <Fact>

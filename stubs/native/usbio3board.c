@@ -6,7 +6,8 @@
  * Each device id is a board of its own. A board keeps its 32 output bytes; its input pins and its
  * extension status come from a plain text settings file, named by an environment setting and read
  * again at every command. While that file is missing the board is unplugged. Every command and its
- * reply is written to standard error.
+ * reply is written to standard error. board_lose_replies makes a board miss replies, as one that
+ * does not answer in time.
  *
  * Settings file: one item a line, hex values, '#' starts a comment.
  *     status 0F        extension status, the value of the FC reply
@@ -31,6 +32,7 @@ struct board {
     int status;
     char replies[QUEUE_MAX][REPLY_MAX];
     int head, count;
+    int lose;             /* commands still to go without a reply */
 };
 
 static struct board boards[] = {
@@ -180,7 +182,11 @@ int board_command(const char *id, const unsigned char *data, int len)
         cmd[n] = (char)data[n], n++;
     cmd[n] = '\0';
     run(b, cmd, reply);
-    fprintf(stderr, "board %s: %s -> %s\n", b->setting, cmd, reply);
+    fprintf(stderr, "board %s: %s -> %s\n", b->setting, cmd, b->lose > 0 ? "(no reply)" : reply);
+    if (b->lose > 0) {
+        b->lose--;
+        return 1;
+    }
     if (b->count == QUEUE_MAX) {
         b->head = (b->head + 1) % QUEUE_MAX;
         b->count--;
@@ -188,6 +194,14 @@ int board_command(const char *id, const unsigned char *data, int len)
     snprintf(b->replies[(b->head + b->count) % QUEUE_MAX], REPLY_MAX, "%s\r", reply);
     b->count++;
     return 1;
+}
+
+/* The board's next n commands get no reply. */
+void board_lose_replies(const char *id, int n)
+{
+    struct board *b = find_board(id);
+    if (b)
+        b->lose = n;
 }
 
 /* A read: the oldest waiting reply, CR included, and its length; -1 when none waits. */
