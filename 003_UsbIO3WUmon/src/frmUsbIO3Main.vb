@@ -109,14 +109,13 @@ Friend Class frmUsbIO3Main
         USB_IO3WB.GetStatus()
         SELBD = USB_IO3WB.ExtIoF
 
-        ' When ExtIoF is 0, PTNUM keeps its earlier values.
+        ' PTNUM is cleared first, so a status of 0 enables no row.
+        For cnt = 0 To 7
+
+            PTNUM(0, cnt \ 2) = 0
+            PTNUM(1, cnt \ 2) = 0
+        Next cnt
         If USB_IO3WB.ExtIoF <> 0 Then
-
-            For cnt = 0 To 7
-
-                PTNUM(0, cnt \ 2) = 0
-                PTNUM(1, cnt \ 2) = 0
-            Next cnt
             For cnt = 0 To 7
                 ' Each DIP bit enables half a group. An even bit sets the low nibble (&HF) and an
                 ' odd bit sets the high nibble (&HF0). For example, SELBD = &H05 gives &H0F for

@@ -28,6 +28,11 @@ Public Class MonitorRulesTests
         Assert.False(f.lblOut(4).Enabled Or f.lblInp(7).Enabled)
         f.optPort(2).Checked = True
         Assert.False(f.lblOut(0).Enabled Or f.lblInp(0).Enabled)
+        f.optPort(0).Checked = True
+        Board("00")
+        f.cmdClose.PerformClick()
+        f.cmdOpen.PerformClick()
+        Assert.False(f.lblOut(4).Enabled Or f.lblInp(7).Enabled)
     End Sub
 
     <Fact>

@@ -116,12 +116,12 @@ Partial Friend Class frmUsbIO3AMain
 
         USB_IO3WB_A.GetStatus_A()
         SELBDA = USB_IO3WB_A.ExtIoFA
-        ' If ExtIoFA is zero the masks keep their earlier contents, all zero on first use.
+        ' The masks are cleared first, so an ExtIoFA of zero enables no row.
+        For ii = 0 To 7
+            PTNUMA(0, ii \ 2) = 0
+            PTNUMA(1, ii \ 2) = 0
+        Next ii
         If (SELBDA) Then
-            For ii = 0 To 7
-                PTNUMA(0, ii \ 2) = 0
-                PTNUMA(1, ii \ 2) = 0
-            Next ii
             For ii = 0 To 7
                 ' Each ExtIoFA bit enables half a group: even bit ii sets the low nibble and odd
                 ' bit ii the high nibble of group ii \ 2. Example: &H05 (bits 0 and 2) gives &H0F

@@ -194,6 +194,10 @@ Public Class MonitorRulesTests
         f.optPort(1).Checked = True
         Assert.True(f.lblOut(3).Enabled And f.lblInp(0).Enabled)
         Assert.False(f.lblOut(4).Enabled Or f.lblInp(7).Enabled)
+        Board("00")
+        f.cmdCloseA.PerformClick()
+        f.cmdOpenA.PerformClick()
+        Assert.False(f.lblOut(3).Enabled Or f.lblInp(0).Enabled)
     End Sub
 
     <Fact>

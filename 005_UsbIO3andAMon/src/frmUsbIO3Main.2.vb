@@ -397,12 +397,12 @@ ExitProc:
         Dim i As Short
         GetStatus()
         SELBD = ExtIoF
-        ' With a zero status, PTNUM keeps whatever it held before.
+        ' PTNUM is cleared first, so a zero status enables no row.
+        For i = 0 To 7
+            PTNUM(0, i \ 2) = 0
+            PTNUM(1, i \ 2) = 0
+        Next i
         If ExtIoF <> 0 Then
-            For i = 0 To 7
-                PTNUM(0, i \ 2) = 0
-                PTNUM(1, i \ 2) = 0
-            Next i
             For i = 0 To 7
                 ' Each set status bit enables one nibble of group i \ 2: even bits the low four
                 ' labels, odd bits the high four. Example: &H0B gives group 0 &HFF and group 1
@@ -610,11 +610,11 @@ ExitProc:
         Dim i As Short
         GetStatus_A()
         SELBDA = ExtIoFA
+        For i = 0 To 7
+            PTNUMA(0, i \ 2) = 0
+            PTNUMA(1, i \ 2) = 0
+        Next i
         If ExtIoFA <> 0 Then
-            For i = 0 To 7
-                PTNUMA(0, i \ 2) = 0
-                PTNUMA(1, i \ 2) = 0
-            Next i
             For i = 0 To 7
                 If (SELBDA And (2 ^ i)) <> 0 Then
                     If ((i + 1) Mod 2) <> 0 Then

@@ -21,6 +21,13 @@ Public Class MonitorTests
         Assert.True(f.TimIOM.Enabled And f.TimIOMA.Enabled)
         Assert.True(f.cmdByteOut.Enabled And f.cmdByteOutA.Enabled And f.lblOut(7).Enabled And f.lblInpA(7).Enabled)
         Assert.False(f.cmdOpen.Enabled Or f.cmdOpenA.Enabled)
+        File.WriteAllText(Path.Combine(Folder, "board.txt"), "status 00")
+        File.WriteAllText(Path.Combine(Folder, "boardA.txt"), "status 00")
+        f.cmdClose.PerformClick()
+        f.cmdCloseA.PerformClick()
+        f.cmdOpen.PerformClick()
+        f.cmdOpenA.PerformClick()
+        Assert.False(f.lblOut(7).Enabled Or f.lblInpA(7).Enabled)
     End Sub
 
     <Fact>
