@@ -187,6 +187,10 @@ namespace USBIO3NS.Tests
 			f.optPort1.Checked = true;
 			Assert.True(f.lblOut3.Enabled && f.lblInp0.Enabled);
 			Assert.False(f.lblOut4.Enabled || f.lblInp7.Enabled);
+			Board("00");
+			f.cmdClose.PerformClick();
+			f.cmdOpen.PerformClick();
+			Assert.False(f.lblOut3.Enabled || f.lblInp0.Enabled);
 		}
 
 		[Fact]

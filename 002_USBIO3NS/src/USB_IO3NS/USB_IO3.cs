@@ -286,7 +286,7 @@ namespace USB_IO3NS
 
             Sleep(1);
             flg = UsbSndGetRep((string)("EO" + RightStr("0" + PT.ToString("X"), 2)), 0);
-            if (flg != 0) TimeOutMessage();
+            if (flg != 0) { TimeOutMessage(); return 0; }
             return HexToIntTow(gRcv.Substring(3, 2));
         }
 
@@ -318,7 +318,7 @@ namespace USB_IO3NS
 
             Sleep(1);
             flg = UsbSndGetRep((string)("EI" + RightStr("0" + PT.ToString("X"), 2)), 0);
-            if (flg != 0) TimeOutMessage();
+            if (flg != 0) { TimeOutMessage(); return 0; }
             return HexToIntTow(gRcv.Substring(3, 2));
         }
 
@@ -339,6 +339,7 @@ namespace USB_IO3NS
             //hexadecimal,extIO flag:2 last byte
 
             flg = UsbSndGetRep((string)("FC"), 0);
+            if (flg != 0) { TimeOutMessage(); return; }
             ExtIoF = HexToInt(gRcv.Substring(3, 2));
             WaitH(10);
             flg = UsbSndGetRep((string)("V"), 0);
@@ -352,7 +353,7 @@ namespace USB_IO3NS
             // pn 0x25 sends "FB20".
             pn = (pn & 0x30);
             int RplL = UsbSndGetRep((string)("FB" + RightStr("0" + pn.ToString("X"), 2)), 0);
-            if (RplL != 0) TimeOutMessage();
+            if (RplL != 0) { TimeOutMessage(); return ""; }
             return gRcv.Substring(5);
         }
 

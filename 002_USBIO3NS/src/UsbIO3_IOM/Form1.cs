@@ -1740,12 +1740,12 @@ namespace UsbIO3_IOM
 			DT = UsbIO3_IOM.Module1.kw();
 			PNUM = UsbIO3_IOM.Module1.ce;
 
-			// A zero mask leaves PTNUM as it was, so the previous enable state stays in place.
+			// PTNUM is cleared first, so a zero mask enables no row.
+			for (I = 0; I <= 7; ++I) {
+				PTNUM[0, (I / 2)] = 0;
+				PTNUM[1, (I / 2)] = 0;
+			}
 			if (PNUM != 0) {
-				for (I = 0; I <= 7; ++I) {
-					PTNUM[0, (I / 2)] = 0;
-					PTNUM[1, (I / 2)] = 0;
-				}
 				for (I = 0; I <= 7; ++I) {
 					if ((PNUM & (1 << I)) != 0) {
 						if ((I + 1) % 2 != 0) {
