@@ -19,8 +19,8 @@ namespace USBIO3NS.Tests
 			Board("03");
 			f.optPort0.Checked = true;
 			f.cmdOpen.PerformClick();
-			Assert.Equal(1, Module1.cu);
-			Assert.Equal(1, Module1.ci);
+			Assert.Equal(1, Module1.ConFlg);
+			Assert.Equal(1, Module1.PollFlg);
 			Assert.True(f.cmdByteOut.Enabled && f.cmdStatusVersion.Enabled && f.cmdClose.Enabled);
 			Assert.False(f.cmdOpen.Enabled);
 			Assert.True(f.lblOut7.Enabled && f.lblInp0.Enabled);
@@ -150,7 +150,7 @@ namespace USBIO3NS.Tests
 		{
 			Form1 f = Opened();
 			f.cmdClose.PerformClick();
-			Assert.Equal(0, Module1.cu);
+			Assert.Equal(0, Module1.ConFlg);
 			Assert.False(USB_IO3.OpenFlag);
 			Assert.False(f.cmdByteOut.Enabled || f.lblOut0.Enabled);
 			Assert.True(f.cmdOpen.Enabled);

@@ -1666,9 +1666,9 @@ namespace UsbIO3_IOM
 
 		private void Form1_FormClosed(object sender, FormClosedEventArgs e)
 		{
-			// km() is called only while cu shows a live connection.
-			if (UsbIO3_IOM.Module1.cu != 0) {
-				UsbIO3_IOM.Module1.km();
+			// USB_Close() is called only while ConFlg shows a live connection.
+			if (UsbIO3_IOM.Module1.ConFlg != 0) {
+				UsbIO3_IOM.Module1.USB_Close();
 			}
 		}
 
@@ -1719,13 +1719,13 @@ namespace UsbIO3_IOM
 
 			if (((IRT != 0) & (MSK != 0))) {
 				T = lblOuts[PN - 1].Text;
-				// This is a toggle: a bit shown as " 0" is sent through kt, as Bit ON does, and
-				// any other bit through ku, as Bit OFF does. The port is the group base in PTiom
+				// This is a toggle: a bit shown as " 0" is sent through BitOn, as Bit ON does, and
+				// any other bit through BitOff, as Bit OFF does. The port is the group base in PTiom
 				// plus the label index.
 				if (T.Substring(MT, 2) == " 0") {
-					UsbIO3_IOM.Module1.kt((PTiom + PN - 1), (MT / 2));
+					UsbIO3_IOM.Module1.BitOn((PTiom + PN - 1), (MT / 2));
 				} else {
-					UsbIO3_IOM.Module1.ku((PTiom + PN - 1), (MT / 2));
+					UsbIO3_IOM.Module1.BitOff((PTiom + PN - 1), (MT / 2));
 				}
 			}
 		}
@@ -1736,9 +1736,10 @@ namespace UsbIO3_IOM
 			int I;
 			int PNUM;
 			string DT = null;
-			// ce is read only after kw() has run, the same order cmdStatusVersion_Click uses.
-			DT = UsbIO3_IOM.Module1.kw();
-			PNUM = UsbIO3_IOM.Module1.ce;
+			// ExtIoF is read only after GetStatusVersion() has run, the same order that
+			// cmdStatusVersion_Click uses.
+			DT = UsbIO3_IOM.Module1.GetStatusVersion();
+			PNUM = UsbIO3_IOM.Module1.ExtIoF;
 
 			// PTNUM is cleared first, so a zero mask enables no row.
 			for (I = 0; I <= 7; ++I) {
@@ -1767,7 +1768,7 @@ namespace UsbIO3_IOM
 		    PTiom = Index  * 16;
 			// The labels are touched only while connected. Otherwise their state is left to
 			// cmdOpen_Click and cmdClose_Click.
-			if (UsbIO3_IOM.Module1.cu != 0) {
+			if (UsbIO3_IOM.Module1.ConFlg != 0) {
 				for (int i = 0; i < 8; i++) {
                     if ((PTNUM[0, Index] & (1 << i)) != 0) {
 						lblOuts[i].Enabled = true;
@@ -1788,21 +1789,21 @@ namespace UsbIO3_IOM
 			int Num;
 			RadioButton objOption = null;
 
-			// On the first call, ds is set to 5, which lies outside the group range 0-3 that PTNUM
-			// allows. This guarantees the first selection differs from ds and gets applied.
-			if ((UsbIO3_IOM.Module1.dt & 1) == 0) {
-				UsbIO3_IOM.Module1.dt |= 1;
-				UsbIO3_IOM.Module1.ds = 5;
+			// On the first call, SelGroup is set to 5, which lies outside the group range 0-3 that
+			// PTNUM allows. This guarantees the first selection differs from SelGroup and gets applied.
+			if ((UsbIO3_IOM.Module1.InitFlg & 1) == 0) {
+				UsbIO3_IOM.Module1.InitFlg |= 1;
+				UsbIO3_IOM.Module1.SelGroup = 5;
 			}
 
 			objOption = (RadioButton)sender;
 			Num = Convert.ToInt32(objOption.Tag);
 
-			if (objOption.Enabled && UsbIO3_IOM.Module1.ds != Num) {
+			if (objOption.Enabled && UsbIO3_IOM.Module1.SelGroup != Num) {
 				SetPortEnable(Num);
 			}
 
-			UsbIO3_IOM.Module1.ds = Num;
+			UsbIO3_IOM.Module1.SelGroup = Num;
 		}
 
 		//---------------======
@@ -1811,7 +1812,7 @@ namespace UsbIO3_IOM
 			int ret;
 			// After upper-casing, 'A' (0x41) minus 0x37 gives 10 and '0' minus 0x30 gives 0. For
 			// example, 'b' gives 11.
-			h = (SByte)UsbIO3_IOM.Module1.toupper(h);
+			h = (SByte)char.ToUpper((char)h);
 			if (h > 0x40) {
 				ret = (h - 0x37);
 			} else {
@@ -1828,18 +1829,18 @@ namespace UsbIO3_IOM
 			RDT = null;
 			WST = "               ";
 
-			// The board is polled only when cu and ci are both set. ci is raised last in
-			// cmdOpen_Click and cleared in cmdClose_Click.
-			if (((UsbIO3_IOM.Module1.cu != 0) & (UsbIO3_IOM.Module1.ci != 0))) {
-				RDT = UsbIO3_IOM.Module1.kx(PTiom);
+			// The board is polled only when ConFlg and PollFlg are both set. PollFlg is raised last
+			// in cmdOpen_Click and cleared in cmdClose_Click.
+			if (((UsbIO3_IOM.Module1.ConFlg != 0) & (UsbIO3_IOM.Module1.PollFlg != 0))) {
+				RDT = UsbIO3_IOM.Module1.GetIOblockData(PTiom);
 				if ((RDT != "")) {
 					DisplayIOM(RDT);
 				}
 			}
-			// dr holds the last cu that was displayed, so lblConf is repainted only when the
-			// connection state changes.
-			if (UsbIO3_IOM.Module1.cu != UsbIO3_IOM.Module1.dr) {
-				if (UsbIO3_IOM.Module1.cu == 1) {
+			// ShownConFlg holds the last ConFlg that was displayed, so lblConf is repainted only when
+			// the connection state changes.
+			if (UsbIO3_IOM.Module1.ConFlg != UsbIO3_IOM.Module1.ShownConFlg) {
+				if (UsbIO3_IOM.Module1.ConFlg == 1) {
 					Color clr = Color.FromArgb(128, 255, 128);
 					lblConf.BackColor = clr;
 					lblConf.Text = WST + "Comm  On";
@@ -1848,7 +1849,7 @@ namespace UsbIO3_IOM
 					lblConf.BackColor = clr;
 					lblConf.Text = WST + "Comm Off";
 				}
-				UsbIO3_IOM.Module1.dr = UsbIO3_IOM.Module1.cu;
+				UsbIO3_IOM.Module1.ShownConFlg = UsbIO3_IOM.Module1.ConFlg;
 			}
 		}
 
@@ -1857,21 +1858,21 @@ namespace UsbIO3_IOM
 		{
 			for (int i = 0; i < 0x40; i += 0x10) {
 				for (int j = 0; j < 8; j++) {
-					string pt = UsbIO3_IOM.Module1.lk(i + j, 2);
+					string pt = UsbIO3_IOM.Module1.IntToHex(i + j, 2);
 					cmbBytePT.Items.Add(pt);
 					cmbBtOnPT.Items.Add(pt);
 					cmbBtOffPT.Items.Add(pt);
 					cmbInPort.Items.Add(pt);
 					cmbQPort.Items.Add(pt);
 				}
-				cmbFBport.Items.Add(UsbIO3_IOM.Module1.lk(i, 2));
+				cmbFBport.Items.Add(UsbIO3_IOM.Module1.IntToHex(i, 2));
 			}
 			for (int i = 0; i < 256; i++) {
-				cmbByteDT.Items.Add(UsbIO3_IOM.Module1.lk(i, 2));
+				cmbByteDT.Items.Add(UsbIO3_IOM.Module1.IntToHex(i, 2));
 			}
 			for (int i = 0; i < 8; i++) {
-				cmbBtOnBT.Items.Add(UsbIO3_IOM.Module1.lk(i, 1));
-				cmbBtOffBT.Items.Add(UsbIO3_IOM.Module1.lk(i, 1));
+				cmbBtOnBT.Items.Add(UsbIO3_IOM.Module1.IntToHex(i, 1));
+				cmbBtOffBT.Items.Add(UsbIO3_IOM.Module1.IntToHex(i, 1));
 			}
 
 			// lblOut_MouseDown and optPorts_CheckedChanged read the index from Tag.
@@ -1892,13 +1893,13 @@ namespace UsbIO3_IOM
 		}
 
 		//---------------======
-		// RDT is kx's 32 hex digits: the 8 output bytes, then the 8 input bytes. Each bit takes
-		// two characters of its row, bit 0 leftmost.
+		// RDT is GetIOblockData's 32 hex digits: the 8 output bytes, then the 8 input bytes. Each
+		// bit takes two characters of its row, bit 0 leftmost.
 		private void DisplayIOM(string RDT)
 		{
 			for (int i = 0; i < 8; i++) {
-				lblOuts[i].Text = BitRow(UsbIO3_IOM.Module1.lo(RDT.Substring(i * 2), 2));
-				lblInps[i].Text = BitRow(UsbIO3_IOM.Module1.lo(RDT.Substring(16 + i * 2), 2));
+				lblOuts[i].Text = BitRow(UsbIO3_IOM.Module1.HexToInt(RDT.Substring(i * 2), 2));
+				lblInps[i].Text = BitRow(UsbIO3_IOM.Module1.HexToInt(RDT.Substring(16 + i * 2), 2));
 			}
 		}
 
@@ -1918,9 +1919,9 @@ namespace UsbIO3_IOM
 
 		private void cmdOpen_Click(object sender, EventArgs e)
 		{
-			// A nonzero result from kl() means the connection opened. On zero, nothing on the form
+			// A nonzero result from USB_Open() means the connection opened. On zero, nothing on the form
 			// changes.
-			if (UsbIO3_IOM.Module1.kl() != 0) {
+			if (UsbIO3_IOM.Module1.USB_Open() != 0) {
 				cmdOpen.Enabled = false;
 				cmdClose.Enabled = true;
 				TimIOM.Enabled = true;
@@ -1954,15 +1955,15 @@ namespace UsbIO3_IOM
 				TimIOM.Enabled = true;
 				// Polling starts only from here, after the controls and the enable table are
 				// ready.
-				UsbIO3_IOM.Module1.ci = 1;
+				UsbIO3_IOM.Module1.PollFlg = 1;
 			}
 		}
 
 		private void cmdClose_Click(object sender, EventArgs e)
 		{
-			// The timer is left running, so the Comm indicator still follows cu after closing.
-			UsbIO3_IOM.Module1.km();
-			UsbIO3_IOM.Module1.ci = 0;
+			// The timer is left running, so the Comm indicator still follows ConFlg after closing.
+			UsbIO3_IOM.Module1.USB_Close();
+			UsbIO3_IOM.Module1.PollFlg = 0;
 			cmdOpen.Enabled = true;
 			cmdClose.Enabled = false;
 
@@ -1983,60 +1984,60 @@ namespace UsbIO3_IOM
 
 		private void cmdOutClr_Click(object sender, EventArgs e)
 		{
-			UsbIO3_IOM.Module1.kq();
+			UsbIO3_IOM.Module1.AllOutCls();
 		}
 
 		//---------------======
 		private void cmdByteOut_Click(object sender, EventArgs e)
 		{
 			int DT;
-			int PT = (int)UsbIO3_IOM.Module1.lo(cmbBytePT.Text, 2);
-			DT = (int)UsbIO3_IOM.Module1.lo(cmbByteDT.Text, 2);
-			UsbIO3_IOM.Module1.kr((PT + 0), DT);
+			int PT = (int)UsbIO3_IOM.Module1.HexToInt(cmbBytePT.Text, 2);
+			DT = (int)UsbIO3_IOM.Module1.HexToInt(cmbByteDT.Text, 2);
+			UsbIO3_IOM.Module1.PortOut((PT + 0), DT);
 		}
 
 		//---------------======
 		private void cmdBitOn_Click(object sender, EventArgs e)
 		{
 			int BT;
-			int PT = (int)UsbIO3_IOM.Module1.lo(cmbBtOnPT.Text, 2);
-			BT = (int)UsbIO3_IOM.Module1.lo(cmbBtOnBT.Text, 1);
-			UsbIO3_IOM.Module1.kt(PT, BT);
+			int PT = (int)UsbIO3_IOM.Module1.HexToInt(cmbBtOnPT.Text, 2);
+			BT = (int)UsbIO3_IOM.Module1.HexToInt(cmbBtOnBT.Text, 1);
+			UsbIO3_IOM.Module1.BitOn(PT, BT);
 		}
 
 		//---------------======
 		private void cmdBitOff_Click(object sender, EventArgs e)
 		{
 			int BT;
-			int PT = (int)UsbIO3_IOM.Module1.lo(cmbBtOffPT.Text, 2);
-			BT = (int)UsbIO3_IOM.Module1.lo(cmbBtOffBT.Text, 1);
-			UsbIO3_IOM.Module1.ku(PT, BT);
+			int PT = (int)UsbIO3_IOM.Module1.HexToInt(cmbBtOffPT.Text, 2);
+			BT = (int)UsbIO3_IOM.Module1.HexToInt(cmbBtOffBT.Text, 1);
+			UsbIO3_IOM.Module1.BitOff(PT, BT);
 		}
 
 		//---------------======
 		private void cmdIinput_Click(object sender, EventArgs e)
 		{
 			int DT;
-			int PT = (int)UsbIO3_IOM.Module1.lo(cmbInPort.Text, 2);
-			DT = UsbIO3_IOM.Module1.kv((PT + 0));
-			lblInpData.Text = UsbIO3_IOM.Module1.lk(DT, 2);
+			int PT = (int)UsbIO3_IOM.Module1.HexToInt(cmbInPort.Text, 2);
+			DT = UsbIO3_IOM.Module1.PortIinp((PT + 0));
+			lblInpData.Text = UsbIO3_IOM.Module1.IntToHex(DT, 2);
 		}
 
 		//---------------======
 		private void cmdQinput_Click(object sender, EventArgs e)
 		{
 			int DT;
-			int PT = (int)UsbIO3_IOM.Module1.lo(cmbQPort.Text, 2);
-			DT = UsbIO3_IOM.Module1.ks(PT);
-			lblQData.Text = UsbIO3_IOM.Module1.lk(DT, 2);
+			int PT = (int)UsbIO3_IOM.Module1.HexToInt(cmbQPort.Text, 2);
+			DT = UsbIO3_IOM.Module1.PortQinp(PT);
+			lblQData.Text = UsbIO3_IOM.Module1.IntToHex(DT, 2);
 		}
 
 		//---------------======
 		private void cmdFBinput_Click(object sender, EventArgs e)
 		{
 			string DT = null;
-			int PT = (int)UsbIO3_IOM.Module1.lo(cmbFBport.Text, 2);
-			DT = UsbIO3_IOM.Module1.kx(PT);
+			int PT = (int)UsbIO3_IOM.Module1.HexToInt(cmbFBport.Text, 2);
+			DT = UsbIO3_IOM.Module1.GetIOblockData(PT);
 			// The first 16 characters are the recorded output and the next 16 are the input,
 			// matching the "8 x 2 chara" layout on the form.
 			if (DT.Length >= 16) {
@@ -2051,9 +2052,9 @@ namespace UsbIO3_IOM
 		private void cmdStatusVersion_Click(object sender, EventArgs e)
 		{
 			string T = null;
-			T = UsbIO3_IOM.Module1.kw();
+			T = UsbIO3_IOM.Module1.GetStatusVersion();
 			lblVersion.Text = T;
-			lblStatus.Text = UsbIO3_IOM.Module1.lk((int)UsbIO3_IOM.Module1.ce, 2);
+			lblStatus.Text = UsbIO3_IOM.Module1.IntToHex((int)UsbIO3_IOM.Module1.ExtIoF, 2);
 		}
 	}
 

@@ -5,64 +5,62 @@ using USB_IO3NS;
 namespace UsbIO3_IOM
 {
 	/// <summary>
-	/// The short names that Form1 calls, each a call onto USB_IO3NS.USB_IO3, and the state that
+	/// The calls that Form1 makes, each onto USB_IO3NS.USB_IO3, and the state that
 	/// Form1 keeps here.
 	/// </summary>
 	static class Module1
 	{
-		public static int cu;	// 1 while the board is open, else 0
-		public static int ce;	// the extension status of the last kw()
-		public static int ci;	// 1 while the monitor may poll
-		public static int dr;	// the cu that lblConf shows
-		public static int dt;	// bit 0: optPorts_CheckedChanged has run
-		public static int ds;	// the selected port group
+		public static int ConFlg;	// 1 while the board is open, else 0
+		public static int ExtIoF;	// the extension status of the last GetStatusVersion()
+		public static int PollFlg;	// 1 while the monitor may poll
+		public static int ShownConFlg;	// the ConFlg that lblConf shows
+		public static int InitFlg;	// bit 0: optPorts_CheckedChanged has run
+		public static int SelGroup;	// the selected port group
 
-		public static int kl()
+		public static int USB_Open()
 		{
-			cu = USB_IO3.USB_Open() ? 1 : 0;
-			return cu;
+			ConFlg = USB_IO3.USB_Open() ? 1 : 0;
+			return ConFlg;
 		}
 
-		public static void km()
+		public static void USB_Close()
 		{
 			USB_IO3.USB_Close();
-			cu = 0;
+			ConFlg = 0;
 		}
 
-		public static void kq() { USB_IO3.AllOutCls(); }
+		public static void AllOutCls() { USB_IO3.AllOutCls(); }
 
-		public static void kr(int pt, int data) { USB_IO3.PortOut(pt, data); }
+		public static void PortOut(int pt, int data) { USB_IO3.PortOut(pt, data); }
 
-		public static void kt(int pt, int bt) { USB_IO3.BitOn(pt, bt); }
+		public static void BitOn(int pt, int bt) { USB_IO3.BitOn(pt, bt); }
 
-		public static void ku(int pt, int bt) { USB_IO3.BitOff(pt, bt); }
+		public static void BitOff(int pt, int bt) { USB_IO3.BitOff(pt, bt); }
 
-		public static int kv(int pt) { return USB_IO3.PortIinp(pt); }
+		public static int PortIinp(int pt) { return USB_IO3.PortIinp(pt); }
 
-		public static int ks(int pt) { return USB_IO3.PortQinp(pt); }
+		public static int PortQinp(int pt) { return USB_IO3.PortQinp(pt); }
 
-		public static string kx(int pt) { return USB_IO3.GetIOblockData(pt); }
+		public static string GetIOblockData(int pt) { return USB_IO3.GetIOblockData(pt); }
 
-		public static string kw()
+		public static string GetStatusVersion()
 		{
 			USB_IO3.GetStatus();
-			ce = USB_IO3.ExtIoF;
+			ExtIoF = USB_IO3.ExtIoF;
 			return USB_IO3.VerStr;
 		}
 
 		/// <summary>The first n characters of s read as hex, as Val("&amp;H" ...) reads them.</summary>
-		public static int lo(string s, int n)
+		public static int HexToInt(string s, int n)
 		{
 			return (int)Conversion.Val("&H" + (s.Length > n ? s.Substring(0, n) : s));
 		}
 
 		/// <summary>v as its last n hex digits.</summary>
-		public static string lk(int v, int n)
+		public static string IntToHex(int v, int n)
 		{
 			string s = v.ToString("X").PadLeft(n, '0');
 			return s.Substring(s.Length - n);
 		}
-
-		public static int toupper(int c) { return char.ToUpper((char)c); }
 	}
 }
