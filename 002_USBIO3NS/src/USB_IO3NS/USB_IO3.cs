@@ -114,15 +114,14 @@ namespace USB_IO3NS
             uint numberOfBytesWritten;
             string sndString = "";
 
-            // A carriage return ends every command. GetBytes replaces the 64-byte array with one
-            // sized to the text, and non-ASCII characters become '?'.
+            // A carriage return ends every command. GetBytes gives an array sized to the text, and
+            // non-ASCII characters become '?'.
             sndString = sndStr + "\r";           
-            byte[] sndByte = new byte[64];
 
             ASCIIEncoding encoding = new ASCIIEncoding();
-            sndByte = encoding.GetBytes(sndString);
+            byte[] sndByte = encoding.GetBytes(sndString);
             numberOfBytesWritten = Convert.ToUInt32(sndByte.Length);
-            success = myWinUsbDevice.SendViaBulkTransfer(ref sndByte, Convert.ToUInt32(numberOfBytesWritten));
+            success = myWinUsbDevice.SendViaBulkTransfer(ref sndByte, numberOfBytesWritten);
             
 
             return success;
@@ -131,13 +130,13 @@ namespace USB_IO3NS
         public static bool ReadDataViaBulkTransfer()
         {
             uint numberOfBytesRead = 0;
-            uint numberOfBytesToRead = Convert.ToUInt32(64);
+            uint numberOfBytesToRead = 64;
             bool success = false;
 
 
             try
             {
-                myWinUsbDevice.ReadViaBulkTransfer(Convert.ToByte(myWinUsbDevice.myDevInfo.bulkInPipe), numberOfBytesToRead, ref rcvbuffer, ref numberOfBytesRead, ref success);
+                myWinUsbDevice.ReadViaBulkTransfer(myWinUsbDevice.myDevInfo.bulkInPipe, numberOfBytesToRead, ref rcvbuffer, ref numberOfBytesRead, ref success);
 
                 if (success)
                 {
@@ -147,8 +146,7 @@ namespace USB_IO3NS
                     string rcvdData = encoding.GetString(rcvbuffer);
                     // The last received byte is dropped. A read must return at least one byte, or
                     // Substring throws and the catch below ends the program.
-                    int snl = (int)numberOfBytesRead - 1;
-                    rcvdData = rcvdData.Substring(0, snl);
+                    rcvdData = rcvdData.Substring(0, (int)numberOfBytesRead - 1);
                     gRcv = rcvdData;
                 }
                 else
@@ -175,15 +173,14 @@ namespace USB_IO3NS
             try
             {
                 sndString = sndStr + "\r";
-                byte[] sndByte = new byte[64];
                 ASCIIEncoding encoding = new ASCIIEncoding();
-                sndByte = encoding.GetBytes(sndString);
+                byte[] sndByte = encoding.GetBytes(sndString);
                 numberOfBytesWritten = Convert.ToUInt32(sndByte.Length);
 
                 // With no open device, nothing is sent and false is returned.
                 if (OpenFlag)
                 {
-                    success = myWinUsbDevice.SendViaBulkTransfer(ref sndByte, Convert.ToUInt32(numberOfBytesWritten));
+                    success = myWinUsbDevice.SendViaBulkTransfer(ref sndByte, numberOfBytesWritten);
                     // The &= always runs the read, even after a failed send, so gRcv is refreshed
                     // either way.
                     success &= ReadDataViaBulkTransfer();
@@ -275,7 +272,7 @@ namespace USB_IO3NS
             int OTno;
             // Port and data go as two hex digits each, so PT 0x12 and DT 0xA5 send "EO12A5".
             // RightStr keeps only the last two digits, so values above 0xFF are cut.
-            flg = UsbSndGetRep((string)("EO" + RightStr("0" + PT.ToString("X"), 2) + RightStr("0" + DT.ToString("X"), 2)), 0);
+            flg = UsbSndGetRep("EO" + RightStr("0" + PT.ToString("X"), 2) + RightStr("0" + DT.ToString("X"), 2), 0);
             if (flg != 0) TimeOutMessage();
             OTno = GetOutTblNo(PT);
             OutTbl[OTno] = DT;
@@ -285,9 +282,9 @@ namespace USB_IO3NS
         {
 
             Sleep(1);
-            flg = UsbSndGetRep((string)("EO" + RightStr("0" + PT.ToString("X"), 2)), 0);
+            flg = UsbSndGetRep("EO" + RightStr("0" + PT.ToString("X"), 2), 0);
             if (flg != 0) { TimeOutMessage(); return 0; }
-            return HexToIntTow(gRcv.Substring(3, 2));
+            return HexToIntTwo(gRcv.Substring(3, 2));
         }
 
         public static void BitOn(int PT, int BT)
@@ -296,7 +293,7 @@ namespace USB_IO3NS
             if (BT > 7) return;
             // The bit goes as one hex digit, so PT 0x21 and BT 3 send "EN213". Bits above 7 return
             // with no command sent.
-            flg = UsbSndGetRep((string)("EN" + RightStr("0" + PT.ToString("X"), 2) + BT.ToString("X")), 0);
+            flg = UsbSndGetRep("EN" + RightStr("0" + PT.ToString("X"), 2) + BT.ToString("X"), 0);
             if (flg != 0) TimeOutMessage();
             OTno = GetOutTblNo(PT);
             // The OutTbl copy changes only after the command is sent.
@@ -307,7 +304,7 @@ namespace USB_IO3NS
         {
             int OTno;
             if (BT > 7) return;
-            flg = UsbSndGetRep((string)("EF" + RightStr("0" + PT.ToString("X"), 2) + BT.ToString("X")), 0);
+            flg = UsbSndGetRep("EF" + RightStr("0" + PT.ToString("X"), 2) + BT.ToString("X"), 0);
             if (flg != 0) TimeOutMessage();
             OTno = GetOutTblNo(PT);
             OutTbl[OTno] &= ~(1 << BT);
@@ -317,9 +314,9 @@ namespace USB_IO3NS
         {
 
             Sleep(1);
-            flg = UsbSndGetRep((string)("EI" + RightStr("0" + PT.ToString("X"), 2)), 0);
+            flg = UsbSndGetRep("EI" + RightStr("0" + PT.ToString("X"), 2), 0);
             if (flg != 0) { TimeOutMessage(); return 0; }
-            return HexToIntTow(gRcv.Substring(3, 2));
+            return HexToIntTwo(gRcv.Substring(3, 2));
         }
 
         public static void USB_Close_ReOpen()
@@ -338,11 +335,11 @@ namespace USB_IO3NS
         {
             //hexadecimal,extIO flag:2 last byte
 
-            flg = UsbSndGetRep((string)("FC"), 0);
+            flg = UsbSndGetRep("FC", 0);
             if (flg != 0) { TimeOutMessage(); return; }
             ExtIoF = HexToInt(gRcv.Substring(3, 2));
             WaitH(10);
-            flg = UsbSndGetRep((string)("V"), 0);
+            flg = UsbSndGetRep("V", 0);
             if (flg != 0) TimeOutMessage();
             VerStr = gRcv;
         }
@@ -352,7 +349,7 @@ namespace USB_IO3NS
             // Only bits 4 and 5 are kept, so the block is 0x00, 0x10, 0x20 or 0x30. For example,
             // pn 0x25 sends "FB20".
             pn = (pn & 0x30);
-            int RplL = UsbSndGetRep((string)("FB" + RightStr("0" + pn.ToString("X"), 2)), 0);
+            int RplL = UsbSndGetRep("FB" + RightStr("0" + pn.ToString("X"), 2), 0);
             if (RplL != 0) { TimeOutMessage(); return ""; }
             return gRcv.Substring(5);
         }
@@ -410,7 +407,6 @@ namespace USB_IO3NS
 
             int rplx;
             int rplFlg = 0;
-            String inpstr;
 
             if (!(OpenFlag)) return -1;
 
@@ -439,7 +435,6 @@ namespace USB_IO3NS
                 UerrR += 1;
                 USB_Close_ReOpen();
                 ReadDataViaBulkTransfer();
-                inpstr = gRcv;
             }
             return rplx;
         }
@@ -534,7 +529,7 @@ namespace USB_IO3NS
         /// Reads exactly two characters, with no check for other characters. Letters map by - 55
         /// ('A' to 10) and digits by - 48, so "3C" gives 3 &lt;&lt; 4 | 12 = 60.
         /// </summary>
-        static Int32 HexToIntTow(string h)
+        static Int32 HexToIntTwo(string h)
         {
             int i1;
             int i2;

@@ -1684,7 +1684,6 @@ namespace UsbIO3_IOM
 			long IOUT;
 			string T = null;
 			Label OBJ = null;
-			T = null;
 
 			short MT;
 			short MY;
@@ -1825,9 +1824,7 @@ namespace UsbIO3_IOM
 		private void TimIOM_Tick(object sender, EventArgs e)
 		{
 			string RDT;
-			string WST = null;
-			RDT = null;
-			WST = "               ";
+			string WST = "               ";
 
 			// The board is polled only when ConFlg and PollFlg are both set. PollFlg is raised last
 			// in cmdOpen_Click and cleared in cmdClose_Click.
@@ -1841,12 +1838,10 @@ namespace UsbIO3_IOM
 			// the connection state changes.
 			if (UsbIO3_IOM.Module1.ConFlg != UsbIO3_IOM.Module1.ShownConFlg) {
 				if (UsbIO3_IOM.Module1.ConFlg == 1) {
-					Color clr = Color.FromArgb(128, 255, 128);
-					lblConf.BackColor = clr;
+					lblConf.BackColor = Color.FromArgb(128, 255, 128);
 					lblConf.Text = WST + "Comm  On";
 				} else {
-					Color clr = Color.FromArgb(255, 128, 128);
-					lblConf.BackColor = clr;
+					lblConf.BackColor = Color.FromArgb(255, 128, 128);
 					lblConf.Text = WST + "Comm Off";
 				}
 				UsbIO3_IOM.Module1.ShownConFlg = UsbIO3_IOM.Module1.ConFlg;
@@ -1991,17 +1986,17 @@ namespace UsbIO3_IOM
 		private void cmdByteOut_Click(object sender, EventArgs e)
 		{
 			int DT;
-			int PT = (int)UsbIO3_IOM.Module1.HexToInt(cmbBytePT.Text, 2);
-			DT = (int)UsbIO3_IOM.Module1.HexToInt(cmbByteDT.Text, 2);
-			UsbIO3_IOM.Module1.PortOut((PT + 0), DT);
+			int PT = UsbIO3_IOM.Module1.HexToInt(cmbBytePT.Text, 2);
+			DT = UsbIO3_IOM.Module1.HexToInt(cmbByteDT.Text, 2);
+			UsbIO3_IOM.Module1.PortOut(PT, DT);
 		}
 
 		//---------------======
 		private void cmdBitOn_Click(object sender, EventArgs e)
 		{
 			int BT;
-			int PT = (int)UsbIO3_IOM.Module1.HexToInt(cmbBtOnPT.Text, 2);
-			BT = (int)UsbIO3_IOM.Module1.HexToInt(cmbBtOnBT.Text, 1);
+			int PT = UsbIO3_IOM.Module1.HexToInt(cmbBtOnPT.Text, 2);
+			BT = UsbIO3_IOM.Module1.HexToInt(cmbBtOnBT.Text, 1);
 			UsbIO3_IOM.Module1.BitOn(PT, BT);
 		}
 
@@ -2009,8 +2004,8 @@ namespace UsbIO3_IOM
 		private void cmdBitOff_Click(object sender, EventArgs e)
 		{
 			int BT;
-			int PT = (int)UsbIO3_IOM.Module1.HexToInt(cmbBtOffPT.Text, 2);
-			BT = (int)UsbIO3_IOM.Module1.HexToInt(cmbBtOffBT.Text, 1);
+			int PT = UsbIO3_IOM.Module1.HexToInt(cmbBtOffPT.Text, 2);
+			BT = UsbIO3_IOM.Module1.HexToInt(cmbBtOffBT.Text, 1);
 			UsbIO3_IOM.Module1.BitOff(PT, BT);
 		}
 
@@ -2018,8 +2013,8 @@ namespace UsbIO3_IOM
 		private void cmdIinput_Click(object sender, EventArgs e)
 		{
 			int DT;
-			int PT = (int)UsbIO3_IOM.Module1.HexToInt(cmbInPort.Text, 2);
-			DT = UsbIO3_IOM.Module1.PortIinp((PT + 0));
+			int PT = UsbIO3_IOM.Module1.HexToInt(cmbInPort.Text, 2);
+			DT = UsbIO3_IOM.Module1.PortIinp(PT);
 			lblInpData.Text = UsbIO3_IOM.Module1.IntToHex(DT, 2);
 		}
 
@@ -2027,7 +2022,7 @@ namespace UsbIO3_IOM
 		private void cmdQinput_Click(object sender, EventArgs e)
 		{
 			int DT;
-			int PT = (int)UsbIO3_IOM.Module1.HexToInt(cmbQPort.Text, 2);
+			int PT = UsbIO3_IOM.Module1.HexToInt(cmbQPort.Text, 2);
 			DT = UsbIO3_IOM.Module1.PortQinp(PT);
 			lblQData.Text = UsbIO3_IOM.Module1.IntToHex(DT, 2);
 		}
@@ -2036,7 +2031,7 @@ namespace UsbIO3_IOM
 		private void cmdFBinput_Click(object sender, EventArgs e)
 		{
 			string DT = null;
-			int PT = (int)UsbIO3_IOM.Module1.HexToInt(cmbFBport.Text, 2);
+			int PT = UsbIO3_IOM.Module1.HexToInt(cmbFBport.Text, 2);
 			DT = UsbIO3_IOM.Module1.GetIOblockData(PT);
 			// The first 16 characters are the recorded output and the next 16 are the input,
 			// matching the "8 x 2 chara" layout on the form.
@@ -2051,10 +2046,8 @@ namespace UsbIO3_IOM
 
 		private void cmdStatusVersion_Click(object sender, EventArgs e)
 		{
-			string T = null;
-			T = UsbIO3_IOM.Module1.GetStatusVersion();
-			lblVersion.Text = T;
-			lblStatus.Text = UsbIO3_IOM.Module1.IntToHex((int)UsbIO3_IOM.Module1.ExtIoF, 2);
+			lblVersion.Text = UsbIO3_IOM.Module1.GetStatusVersion();
+			lblStatus.Text = UsbIO3_IOM.Module1.IntToHex(UsbIO3_IOM.Module1.ExtIoF, 2);
 		}
 	}
 
