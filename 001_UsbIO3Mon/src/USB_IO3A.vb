@@ -177,15 +177,15 @@ Module USB_IO3A
 
     Private Function GetStrUSB(ByVal tout As Integer) As String
         Dim i As Short
-        Dim md As IntPtr
+        Dim ReceiveAddr As IntPtr
         Dim ReceiveHandle As System.Runtime.InteropServices.GCHandle
         Dim rcva As String = ""
 
         ReceiveHandle = System.Runtime.InteropServices.GCHandle.Alloc(Rec_Buf, System.Runtime.InteropServices.GCHandleType.Pinned)
-        md = ReceiveHandle.AddrOfPinnedObject
+        ReceiveAddr = ReceiveHandle.AddrOfPinnedObject
         UsbIO3A_Main.Sleep(1)
         erfA = 1
-        If MPUSBRead(myInPipe, md, BUF_SIZE, LenRcv, tout) <> MPUSB_FAIL Then
+        If MPUSBRead(myInPipe, ReceiveAddr, BUF_SIZE, LenRcv, tout) <> MPUSB_FAIL Then
             erfA = 0
             For i = 0 To LenRcv - 1
                 ' CR bytes are dropped while the reply is copied into the string.
@@ -204,7 +204,7 @@ Module USB_IO3A
 
     Private Sub PutStrUSB(ByVal snd As String)
         Dim i As Short
-        Dim a1 As Integer
+        Dim sndLen As Integer
 
         If ((myOutPipe <> INVALID_HANDLE_VALUE) And (myInPipe <> INVALID_HANDLE_VALUE)) Then
 
@@ -212,10 +212,9 @@ Module USB_IO3A
                 Send_Buf(i) = Asc(Mid(snd, i + 1, 1))
             Next
             Send_Buf(i) = &HD
-            a1 = 20
-            ' MP_READ has the same value, 1, as MPUSB_SUCCESS.
-            If (Send(Send_Buf, a1, 1000) <> MP_READ) Then
-                erfA = MP_READ
+            sndLen = 20
+            If (Send(Send_Buf, sndLen, 1000) <> MPUSB_SUCCESS) Then
+                erfA = 1
                 Call DspErrMs("Failed to send data")
             End If
         End If
@@ -224,7 +223,6 @@ Module USB_IO3A
     Private Sub USB_Write(ByVal WrtMes As String)
         Dim i, RCNT As Short
         Dim sndLen As Integer
-        Dim rcv As String
 
         RCNT = 0
 
@@ -241,13 +239,13 @@ Module USB_IO3A
             ' Exactly 20 bytes are sent, so a command plus its CR must fit in 20 bytes. Any bytes
             ' after the CR keep whatever earlier commands left in Send_Buf.
             sndLen = 20
-            If (Send(Send_Buf, sndLen, 1000) <> MP_READ) Then
+            If (Send(Send_Buf, sndLen, 1000) <> MPUSB_SUCCESS) Then
                 If (RCNT < 2) Then
                     RCNT = RCNT + 1
                     UerrN = UerrN + 1
                     ' Reads with a 10 ms timeout and discards the reply before reopening the
                     ' pipes.
-                    rcv = GetStrUSB(10)
+                    Call GetStrUSB(10)
                     Call USB_Close_ReOpen()
                 Else
                     Exit Do
@@ -262,22 +260,21 @@ Module USB_IO3A
 
     Private Function USB_Read() As String
         Dim i As Short
-        Dim a1 As IntPtr
+        Dim ReceiveAddr As IntPtr
         Dim rcva As String = ""
         Dim ReceiveHandle As System.Runtime.InteropServices.GCHandle
 
         ReceiveHandle = System.Runtime.InteropServices.GCHandle.Alloc(Rec_Buf, System.Runtime.InteropServices.GCHandleType.Pinned)
-        a1 = ReceiveHandle.AddrOfPinnedObject
+        ReceiveAddr = ReceiveHandle.AddrOfPinnedObject
 
-        ' MP_WRITE has the same value, 0, as MPUSB_FAIL.
-        If MPUSBRead(myInPipe, a1, BUF_SIZE, LenRcv, 1000) <> MP_WRITE Then
+        If MPUSBRead(myInPipe, ReceiveAddr, BUF_SIZE, LenRcv, 1000) <> MPUSB_FAIL Then
             For i = 0 To LenRcv - 1
                 If Rec_Buf(i) <> &HD Then rcva = rcva + Chr(Rec_Buf(i))
             Next
             For i = 1 To LenRcv
                 If Mid(rcva, i, 1) = vbCr Then
                     rcva = Left(rcva, i)
-                    erfA = MP_WRITE
+                    erfA = 0
                     Exit For
                 End If
             Next
@@ -383,20 +380,18 @@ Module USB_IO3A
         UsbIO3A_Main.Sleep(1)
         flgA = UsbSndGetRep("EI" + Right("0" & Hex(pt), 2), 0)
         If flgA Then TimeOutMessage()
-        PortIinp_A = (Val("&H" + Mid(gRcvA, 4, 2)))
+        PortIinp_A = Val("&H" + Mid(gRcvA, 4, 2))
 
     End Function
 
     Public Sub GetStatus_A()
-        Dim i As Short
 
         ' This reply is not checked for a timeout before ExtIoFA is parsed from it.
         flgA = UsbSndGetRep("FC", 0)
         ExtIoFA = Val("&H" + Mid(gRcvA, 4, 2))
 
         ' Waits 10 ms between the "FC" and "V" commands.
-        i = 10
-        Call WaitH(i)
+        Call WaitH(10)
         flgA = UsbSndGetRep("V", 0)
         If flgA Then TimeOutMessage()
         VerStrA = gRcvA
@@ -537,7 +532,6 @@ Module USB_IO3A
     ''' failure ends the program in TimeOutMessage, so the last assignment is never reached.
     ''' </summary>
     Private Function UsbSndGetRep(ByVal Cm As String, ByVal tout As Short) As Short
-        Dim erp As String
         Dim erf As Short
         Dim RCNT As Short
 
@@ -564,7 +558,7 @@ Module USB_IO3A
                     RCNT = RCNT + 1
                     UerrR = UerrR + 1
                     Call USB_Close_ReOpen()
-                    erp = GetStrUSB(10)
+                    Call GetStrUSB(10)
                 Else
                     Exit Do
                 End If
@@ -612,7 +606,7 @@ Module USB_IO3A
         i = 0
         If (pt And &HF) < 8 Then
             If pt < 56 Then
-                i = CShort(pt \ 16) * 8 + (pt And &HF)
+                i = (pt \ 16) * 8 + (pt And &HF)
             End If
         End If
         GetOutTblNo = i
