@@ -187,7 +187,6 @@ Module USB_IO3WB
         Dim RcvLng As Integer = 0                '' CR code Pos
         Dim i As Integer
         Dim encoding As New System.Text.ASCIIEncoding          ' Translates bytes into strings.
-        Dim GtStr As String
 
         myWinUsbDevice.ReadViaBulkTransfer(myWinUsbDevice.myDevInfo.bulkInPipe, _
                                            millisecondsTimeout, bytesToRead, _

@@ -23,7 +23,7 @@ Partial Friend Class frmUsbIO3AMain
     Private PTNUMA(2, 4) As Short
 
     Private Sub frmUsbIO3Main_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        Dim i As Short, ii As Short, iii As Short
+        Dim i As Short, ii As Short
         'Detect Flag
         USB_IO3WB_A.OpenFlagA = False
         cmdCloseA.Enabled = False
@@ -111,8 +111,7 @@ Partial Friend Class frmUsbIO3AMain
     'Set Enable PortNumA
     '--------------------------------------------------------------------------------
     Public Sub SetEnablePortNumA()
-        Dim i As Short, ii As Short
-        Dim iSELBD As Short
+        Dim ii As Short
 
         USB_IO3WB_A.GetStatus_A()
         SELBDA = USB_IO3WB_A.ExtIoFA
@@ -144,7 +143,6 @@ Partial Friend Class frmUsbIO3AMain
     Private Sub SetPortEnableA(ByRef Index As Short)
 
         Dim i As Short
-        Dim brn As Boolean
         ' Group index to base port: group 2 gives &H20.
         UsbIO3A_Main.PTiomA = Index * 16
         If USB_IO3WB_A.OpenFlagA Then
@@ -194,7 +192,7 @@ Partial Friend Class frmUsbIO3AMain
     '=========================================================================================
     'Reform data'
     Public Sub ReformIOBA(ByRef r As String, ByRef pt As Short)
-        Dim ii As Short, i As Short
+        Dim ii As Short
         Dim iii As Short
         Dim pf As Short
         ' The third character is the group digit; output bytes are stored from OutTblA(pt * 8), so

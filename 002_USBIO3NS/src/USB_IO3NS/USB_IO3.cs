@@ -101,7 +101,7 @@ namespace USB_IO3NS
                 }
                 return (OpenFlag);
             }
-            catch (Exception ex)
+            catch (Exception)
             {
                 throw;
             }
@@ -154,7 +154,7 @@ namespace USB_IO3NS
                     gRcv = "";
                 }
             }
-            catch (Exception ex)
+            catch (Exception)
             {
                 MessageBox.Show("異常が発生しました(ReadData)\r\nStop to RUN !");
                 Application.Exit();
@@ -186,7 +186,7 @@ namespace USB_IO3NS
                     success &= ReadDataViaBulkTransfer();
                 }
             }
-            catch (Exception ex)
+            catch (Exception)
             {
                 throw;
             }
