@@ -524,15 +524,13 @@ Module USB_IO3WB
     '' *     
     '' ***************************************************************************
     Public Sub GetStatus()
-        Dim wt As Long
         '' Device Comm=FC Port e-In=E
         flg = UsbSndGetRep("FC")
         ' ExtIoF is parsed from the "FC" reply before any timeout check; with an empty reply it
         ' becomes 0.
         ExtIoF = Val("&H" & Mid(gRcv, 4, 2))
-        wt = 10
         ' WaitH keeps the form responsive for 10 msec between the two commands.
-        WaitH(wt)
+        WaitH(10)
         flg = UsbSndGetRep("V")        ''Only Version Data Get (No Waite time)
         If flg Then TimeOutMessage()
         ' VerStr holds the whole reply line, trailing CR included.

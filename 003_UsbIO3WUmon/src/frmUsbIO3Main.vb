@@ -154,7 +154,7 @@ Friend Class frmUsbIO3Main
                 End If
             Next cnt
         End If
-        PlaySound(5)
+        PlaySound(ClickSnd)
     End Sub
 
 
@@ -296,7 +296,7 @@ Friend Class frmUsbIO3Main
             Else
                 BitOff(PTiom Or Index, ConX \ 2)
             End If
-            PlaySound(5)
+            PlaySound(ClickSnd)
         End If
 
     End Sub

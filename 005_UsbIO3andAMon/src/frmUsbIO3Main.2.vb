@@ -314,7 +314,7 @@ ExitProc:
             Else
                 Call BitOff(PTiom Or Index, rx_pix \ 2)
             End If
-            Call PlaySound(5)
+            Call PlaySound(ClickSnd)
         End If
     End Sub
 
@@ -389,7 +389,7 @@ ExitProc:
             Else
                 Call BitOff_A(PTiomA Or Index, rx_pix \ 2)
             End If
-            Call PlaySound(5)
+            Call PlaySound(ClickSnd)
         End If
     End Sub
 
@@ -422,7 +422,6 @@ ExitProc:
 
     Private Sub SetPortEnable(ByRef Index As Short)
         Dim j As Short
-        Dim W As Short
         ' Group k maps to port base k * 16, matching the 00-37 port lists built on load.
         PTiom = Index * &H10
         ' Labels are only changed while the board is open. The sound plays either way, including
@@ -441,8 +440,7 @@ ExitProc:
                 End If
             Next j
         End If
-        W = 5
-        Call PlaySound(W)
+        Call PlaySound(ClickSnd)
     End Sub
 
     Private Sub optPort_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optPort.CheckedChanged
@@ -634,7 +632,6 @@ ExitProc:
     ''' </summary>
     Private Sub SetPortEnableA(ByRef Index As Short)
         Dim j As Short
-        Dim W As Short
         PTiomA = Index * &H10
         If CloseFA = 0 Then
             For j = 0 To 7
@@ -650,7 +647,6 @@ ExitProc:
                 End If
             Next j
         End If
-        W = 5
-        Call PlaySound(W)
+        Call PlaySound(ClickSnd)
     End Sub
 End Class
