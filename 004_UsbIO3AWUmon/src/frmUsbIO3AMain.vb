@@ -197,7 +197,7 @@ Partial Friend Class frmUsbIO3AMain
         Dim pf As Short
         ' The third character is the group digit; output bytes are stored from OutTblA(pt * 8), so
         ' group 2 fills entries 16 to 23.
-        pt = CShort(VB.Val("&H" & Mid(r, 3, 1)))
+        pt = VB.Val("&H" & Mid(r, 3, 1))
         'Out Port Data
         pf = pt * 8
         iii = 0
@@ -283,7 +283,7 @@ Partial Friend Class frmUsbIO3AMain
             s = lblOut.Item(iX).Text
             ' A shown " 0" sends bit on, anything else sends bit off, so each click toggles
             ' against the last display.
-            If Mid(s, CInt(fx + 1), 2) = " 0" Then
+            If Mid(s, fx + 1, 2) = " 0" Then
                 ipt = UsbIO3A_Main.PTiomA Or iX
                 i = CLng(fx) \ CLng(2)
                 USB_IO3WB_A.BitOn_A(ipt, i)
@@ -418,7 +418,7 @@ pp:
 
     Private Sub cmdFBinputA_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFBinputA.Click
         Dim RcvDat As String
-        RcvDat = USB_IO3WB_A.GetIOblockData_A(CShort(VB.Val("&H" & cmbFBportA.Text)))
+        RcvDat = USB_IO3WB_A.GetIOblockData_A(VB.Val("&H" & cmbFBportA.Text))
         ' Block data is 16 hex characters of output bytes followed by 16 of input bytes.
         lblFBoutDTA.Text = Mid(RcvDat, 1, 16)
         lblFBinpDTA.Text = Mid(RcvDat, 17, 16)
