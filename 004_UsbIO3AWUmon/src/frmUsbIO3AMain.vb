@@ -25,7 +25,7 @@ Partial Friend Class frmUsbIO3AMain
     Private Sub frmUsbIO3Main_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Dim i As Short, ii As Short
         'Detect Flag
-        USB_IO3WB_A.OpenFlagA = False
+        USB_IO3A.OpenFlagA = False
         cmdCloseA.Enabled = False
         'Set Form Position
         Me.Top = UsbIO3A_Main.IoFrmTop
@@ -67,7 +67,7 @@ Partial Friend Class frmUsbIO3AMain
         cmdFBinputA.Enabled = False
         cmdStatusVersionA.Enabled = False
 
-        USB_IO3WB_A.gRcvA = ""
+        USB_IO3A.gRcvA = ""
         ' Forces the form into the closed state; the On Error handler in that routine keeps the
         ' reset going even if USB_Close_A raises.
         Me.cmdCloseA_Click(cmdCloseA, New System.EventArgs())
@@ -89,7 +89,7 @@ Partial Friend Class frmUsbIO3AMain
         UsbIO3A_Main.frmUsbIO3MainSave()
 
         'Windows Close
-        If USB_IO3WB_A.OpenFlagA Then USB_IO3WB_A.USB_Close_A()
+        If USB_IO3A.OpenFlagA Then USB_IO3A.USB_Close_A()
         eventArgs.Cancel = Cancel
     End Sub
 
@@ -113,8 +113,8 @@ Partial Friend Class frmUsbIO3AMain
     Public Sub SetEnablePortNumA()
         Dim ii As Short
 
-        USB_IO3WB_A.GetStatus_A()
-        SELBDA = USB_IO3WB_A.ExtIoFA
+        USB_IO3A.GetStatus_A()
+        SELBDA = USB_IO3A.ExtIoFA
         ' The masks are cleared first, so an ExtIoFA of zero enables no row.
         For ii = 0 To 7
             PTNUMA(0, ii \ 2) = 0
@@ -145,7 +145,7 @@ Partial Friend Class frmUsbIO3AMain
         Dim i As Short
         ' Group index to base port: group 2 gives &H20.
         UsbIO3A_Main.PTiomA = Index * 16
-        If USB_IO3WB_A.OpenFlagA Then
+        If USB_IO3A.OpenFlagA Then
             'Out Port
             For i = 0 To 7
                 ' Labels are enabled from the masks only while the device is open; otherwise they
@@ -177,11 +177,11 @@ Partial Friend Class frmUsbIO3AMain
         ' - Event is ocuurring Timer'
         'Get Input port Data & Display
         Dim SndData As String = ""
-        If USB_IO3WB_A.OpenFlagA Then
-            SndData = USB_IO3WB_A.GetIOblockData_A(UsbIO3A_Main.PTiomA)
+        If USB_IO3A.OpenFlagA Then
+            SndData = USB_IO3A.GetIOblockData_A(UsbIO3A_Main.PTiomA)
             ' A reply shorter than 32 characters leaves the display as it is and clears ConFlgA.
             If VB.Len(SndData) >= 32 Then
-                Me.DisplayIOMA(USB_IO3WB_A.gRcvA)
+                Me.DisplayIOMA(USB_IO3A.gRcvA)
                 UsbIO3A_Main.ConFlgA = True
             Else
                 UsbIO3A_Main.ConFlgA = 0
@@ -203,13 +203,13 @@ Partial Friend Class frmUsbIO3AMain
         iii = 0
         For ii = 0 To 7
             ' From character 6, eight output bytes take two hex characters each.
-            USB_IO3WB_A.OutTblA(pf + ii) = VB.Val("&H" & Mid(r, 6 + iii, 2))
+            USB_IO3A.OutTblA(pf + ii) = VB.Val("&H" & Mid(r, 6 + iii, 2))
             iii = iii + 2
         Next ii
         'Blk Input Port Data
         For ii = 0 To 7
             ' The eight input bytes follow at characters 22 to 37, because iii continues from 16.
-            USB_IO3WB_A.BlkInTblA(ii) = VB.Val("&H" & Mid(r, 6 + iii, 2))
+            USB_IO3A.BlkInTblA(ii) = VB.Val("&H" & Mid(r, 6 + iii, 2))
             iii = iii + 2
         Next ii
     End Sub
@@ -229,7 +229,7 @@ Partial Friend Class frmUsbIO3AMain
             ' 16-character " b b b b b b b b" pattern. Bit 0 is the leftmost pair.
             s = lblInp.Item(i \ 2).Text
             For ii = 0 To 15 Step 2
-                If (USB_IO3WB_A.BlkInTblA(i \ 2) And CLng(2 ^ (ii \ 2))) Then
+                If (USB_IO3A.BlkInTblA(i \ 2) And CLng(2 ^ (ii \ 2))) Then
                     Mid(s, ii + 1, 2) = " 1"
                 Else
                     Mid(s, ii + 1, 2) = " 0"
@@ -241,7 +241,7 @@ Partial Friend Class frmUsbIO3AMain
         For i = 0 To 15 Step 2
             s = lblOut.Item(i \ 2).Text
             For ii = 0 To 15 Step 2
-                If (USB_IO3WB_A.OutTblA((pt * 8) + (i \ 2)) And CLng(2 ^ (ii \ 2))) Then
+                If (USB_IO3A.OutTblA((pt * 8) + (i \ 2)) And CLng(2 ^ (ii \ 2))) Then
                     Mid(s, ii + 1, 2) = " 1"
                 Else
                     Mid(s, ii + 1, 2) = " 0"
@@ -286,12 +286,12 @@ Partial Friend Class frmUsbIO3AMain
             If Mid(s, fx + 1, 2) = " 0" Then
                 ipt = UsbIO3A_Main.PTiomA Or iX
                 i = CLng(fx) \ CLng(2)
-                USB_IO3WB_A.BitOn_A(ipt, i)
+                USB_IO3A.BitOn_A(ipt, i)
             Else
                 ' Here i carries the port and ipt the bit, the reverse of the branch above.
                 i = UsbIO3A_Main.PTiomA Or iX
                 ipt = CLng(fx) \ CLng(2)
-                USB_IO3WB_A.BitOff_A(i, ipt)
+                USB_IO3A.BitOff_A(i, ipt)
             End If
             UsbIO3A_Main.PlaySound(5)
         End If
@@ -301,7 +301,7 @@ Partial Friend Class frmUsbIO3AMain
     'Output Port Allclear'
     Private Sub cmdOutClrA_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOutClrA.Click
 
-        USB_IO3WB_A.AllOutCls_A()
+        USB_IO3A.AllOutCls_A()
 
     End Sub
 
@@ -312,11 +312,11 @@ Partial Friend Class frmUsbIO3AMain
         Dim Npt As Short
         Dim pt As Short
 
-        USB_IO3WB_A.USB_Open_A()
-        If USB_IO3WB_A.erfA = 0 Then
+        USB_IO3A.USB_Open_A()
+        If USB_IO3A.erfA = 0 Then
             cmdOpenA.Enabled = False
             cmdCloseA.Enabled = True
-            USB_IO3WB_A.OpenFlagA = True
+            USB_IO3A.OpenFlagA = True
             ' Labels 0 to Npt are enabled only until SetPortEnableA applies the masks below.
             If UsbIO3A_Main.PTiomA Then
                 Npt = 7
@@ -354,8 +354,8 @@ Partial Friend Class frmUsbIO3AMain
         Dim i As Short
         On Error GoTo pp
 
-        USB_IO3WB_A.USB_Close_A()
-        USB_IO3WB_A.OpenFlagA = False
+        USB_IO3A.USB_Close_A()
+        USB_IO3A.OpenFlagA = False
         'Close Button ill off'
         cmdOpenA.Enabled = True
         cmdCloseA.Enabled = False
@@ -389,7 +389,7 @@ pp:
 
         ptnum = VB.Val("&H" & cmbBytePTA.Text)
         dtnum = VB.Val("&H" & cmbByteDTA.Text)
-        USB_IO3WB_A.PortOut_A(ptnum, dtnum)
+        USB_IO3A.PortOut_A(ptnum, dtnum)
 
     End Sub
 
@@ -401,7 +401,7 @@ pp:
         ptnum = VB.Val("&H" & cmbBtOnPTA.Text)
         ' The bit number is read as decimal; this matches the listed items 0 to 7.
         btnum = VB.Val(cmbBtOnBTA.Text)
-        USB_IO3WB_A.BitOn_A(ptnum, btnum)
+        USB_IO3A.BitOn_A(ptnum, btnum)
 
     End Sub
     'Bit OFF'
@@ -411,14 +411,14 @@ pp:
 
         ptnum = VB.Val("&H" & cmbBtOffPTA.Text)
         btnum = VB.Val(cmbBtOffBTA.Text)
-        USB_IO3WB_A.BitOff_A(ptnum, btnum)
+        USB_IO3A.BitOff_A(ptnum, btnum)
     End Sub
 
     'FB-Input Port
 
     Private Sub cmdFBinputA_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdFBinputA.Click
         Dim RcvDat As String
-        RcvDat = USB_IO3WB_A.GetIOblockData_A(VB.Val("&H" & cmbFBportA.Text))
+        RcvDat = USB_IO3A.GetIOblockData_A(VB.Val("&H" & cmbFBportA.Text))
         ' Block data is 16 hex characters of output bytes followed by 16 of input bytes.
         lblFBoutDTA.Text = Mid(RcvDat, 1, 16)
         lblFBinpDTA.Text = Mid(RcvDat, 17, 16)
@@ -429,7 +429,7 @@ pp:
         Dim ptnum As Short
         Dim dat2 As Short
         ptnum = VB.Val("&H" & cmbInPortA.Text)
-        dat2 = USB_IO3WB_A.PortIinp_A(ptnum)
+        dat2 = USB_IO3A.PortIinp_A(ptnum)
         lblInpDataA.Text = RightStr("0" & Hex(dat2), 2)
     End Sub
 
@@ -438,15 +438,15 @@ pp:
         Dim ptnum As Short
         Dim dat2 As Short
         ptnum = VB.Val("&H" & cmbQPortA.Text)
-        dat2 = USB_IO3WB_A.PortQinp_A(ptnum)
+        dat2 = USB_IO3A.PortQinp_A(ptnum)
         lblQDataA.Text = RightStr("0" & Hex(dat2), 2)
     End Sub
 
     'Version
 
     Private Sub cmdStatusVersionA_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdStatusVersionA.Click
-        USB_IO3WB_A.GetStatus_A()
-        lblStatusA.Text = RightStr("0" & Hex(USB_IO3WB_A.ExtIoFA), 2)
-        lblVersionA.Text = USB_IO3WB_A.VerStrA
+        USB_IO3A.GetStatus_A()
+        lblStatusA.Text = RightStr("0" & Hex(USB_IO3A.ExtIoFA), 2)
+        lblVersionA.Text = USB_IO3A.VerStrA
     End Sub
 End Class
