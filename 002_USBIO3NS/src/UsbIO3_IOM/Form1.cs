@@ -3,6 +3,7 @@ using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
 using System.Threading;
+using USB_IO3NS;
 //--------Insert for USB-IO3 -------
 using System.Runtime.InteropServices;
 //
@@ -1722,9 +1723,9 @@ namespace UsbIO3_IOM
 				// any other bit through BitOff, as Bit OFF does. The port is the group base in PTiom
 				// plus the label index.
 				if (T.Substring(MT, 2) == " 0") {
-					UsbIO3_IOM.Module1.BitOn((PTiom + PN - 1), (MT / 2));
+					USB_IO3.BitOn((PTiom + PN - 1), (MT / 2));
 				} else {
-					UsbIO3_IOM.Module1.BitOff((PTiom + PN - 1), (MT / 2));
+					USB_IO3.BitOff((PTiom + PN - 1), (MT / 2));
 				}
 			}
 		}
@@ -1829,7 +1830,7 @@ namespace UsbIO3_IOM
 			// The board is polled only when ConFlg and PollFlg are both set. PollFlg is raised last
 			// in cmdOpen_Click and cleared in cmdClose_Click.
 			if (((UsbIO3_IOM.Module1.ConFlg != 0) & (UsbIO3_IOM.Module1.PollFlg != 0))) {
-				RDT = UsbIO3_IOM.Module1.GetIOblockData(PTiom);
+				RDT = USB_IO3.GetIOblockData(PTiom);
 				if ((RDT != "")) {
 					DisplayIOM(RDT);
 				}
@@ -1979,7 +1980,7 @@ namespace UsbIO3_IOM
 
 		private void cmdOutClr_Click(object sender, EventArgs e)
 		{
-			UsbIO3_IOM.Module1.AllOutCls();
+			USB_IO3.AllOutCls();
 		}
 
 		//---------------======
@@ -1988,7 +1989,7 @@ namespace UsbIO3_IOM
 			int DT;
 			int PT = UsbIO3_IOM.Module1.HexToInt(cmbBytePT.Text, 2);
 			DT = UsbIO3_IOM.Module1.HexToInt(cmbByteDT.Text, 2);
-			UsbIO3_IOM.Module1.PortOut(PT, DT);
+			USB_IO3.PortOut(PT, DT);
 		}
 
 		//---------------======
@@ -1997,7 +1998,7 @@ namespace UsbIO3_IOM
 			int BT;
 			int PT = UsbIO3_IOM.Module1.HexToInt(cmbBtOnPT.Text, 2);
 			BT = UsbIO3_IOM.Module1.HexToInt(cmbBtOnBT.Text, 1);
-			UsbIO3_IOM.Module1.BitOn(PT, BT);
+			USB_IO3.BitOn(PT, BT);
 		}
 
 		//---------------======
@@ -2006,7 +2007,7 @@ namespace UsbIO3_IOM
 			int BT;
 			int PT = UsbIO3_IOM.Module1.HexToInt(cmbBtOffPT.Text, 2);
 			BT = UsbIO3_IOM.Module1.HexToInt(cmbBtOffBT.Text, 1);
-			UsbIO3_IOM.Module1.BitOff(PT, BT);
+			USB_IO3.BitOff(PT, BT);
 		}
 
 		//---------------======
@@ -2014,7 +2015,7 @@ namespace UsbIO3_IOM
 		{
 			int DT;
 			int PT = UsbIO3_IOM.Module1.HexToInt(cmbInPort.Text, 2);
-			DT = UsbIO3_IOM.Module1.PortIinp(PT);
+			DT = USB_IO3.PortIinp(PT);
 			lblInpData.Text = UsbIO3_IOM.Module1.IntToHex(DT, 2);
 		}
 
@@ -2023,7 +2024,7 @@ namespace UsbIO3_IOM
 		{
 			int DT;
 			int PT = UsbIO3_IOM.Module1.HexToInt(cmbQPort.Text, 2);
-			DT = UsbIO3_IOM.Module1.PortQinp(PT);
+			DT = USB_IO3.PortQinp(PT);
 			lblQData.Text = UsbIO3_IOM.Module1.IntToHex(DT, 2);
 		}
 
@@ -2032,7 +2033,7 @@ namespace UsbIO3_IOM
 		{
 			string DT = null;
 			int PT = UsbIO3_IOM.Module1.HexToInt(cmbFBport.Text, 2);
-			DT = UsbIO3_IOM.Module1.GetIOblockData(PT);
+			DT = USB_IO3.GetIOblockData(PT);
 			// The first 16 characters are the recorded output and the next 16 are the input,
 			// matching the "8 x 2 chara" layout on the form.
 			if (DT.Length >= 16) {

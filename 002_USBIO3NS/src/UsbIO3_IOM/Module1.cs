@@ -5,8 +5,8 @@ using USB_IO3NS;
 namespace UsbIO3_IOM
 {
 	/// <summary>
-	/// The calls that Form1 makes, each onto USB_IO3NS.USB_IO3, and the state that
-	/// Form1 keeps here.
+	/// Form1's open, close and status calls onto USB_IO3NS.USB_IO3, which keep the state that
+	/// Form1 reads here, and its hex conversions.
 	/// </summary>
 	static class Module1
 	{
@@ -28,20 +28,6 @@ namespace UsbIO3_IOM
 			USB_IO3.USB_Close();
 			ConFlg = 0;
 		}
-
-		public static void AllOutCls() { USB_IO3.AllOutCls(); }
-
-		public static void PortOut(int pt, int data) { USB_IO3.PortOut(pt, data); }
-
-		public static void BitOn(int pt, int bt) { USB_IO3.BitOn(pt, bt); }
-
-		public static void BitOff(int pt, int bt) { USB_IO3.BitOff(pt, bt); }
-
-		public static int PortIinp(int pt) { return USB_IO3.PortIinp(pt); }
-
-		public static int PortQinp(int pt) { return USB_IO3.PortQinp(pt); }
-
-		public static string GetIOblockData(int pt) { return USB_IO3.GetIOblockData(pt); }
 
 		public static string GetStatusVersion()
 		{
